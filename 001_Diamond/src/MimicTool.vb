@@ -1,0 +1,111 @@
+Public Class MimicTool
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents sckServer As New DiamondTool.Connection.VMSocket
+    Friend WithEvents sckClient As New DiamondTool.Connection.VMSocket
+    Friend WithEvents HabboList As New DiamondTool.Habbos.HabboCollection
+    Dim CurrentHabbo As DiamondTool.Habbos.Habbo
+    Friend IDVL64, HotelDomain As String
+    Private RoomID As UInteger
+    Friend ReadOnly Chr1 As Char = Convert.ToChar(1)
+    Friend ReadOnly Chr2 As Char = Convert.ToChar(2)
+
+    Private Sub btnStartMimic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub btnMimicOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        frmMimicOptions.Show()
+        frmMimicOptions.Focus()
+    End Sub
+
+    Private Sub MimicTool_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If My.Settings.Entered Then
+        Else
+            Me.TitleText = "Mimic Tool (Trial Version)"
+        End If
+    End Sub
+
+    Private Sub btnGetInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            If CurrentHabbo Is Nothing Then Throw New Exception("User's data not found." & Environment.NewLine & "Make sure the user is still there or try reloading the room.")
+            With CurrentHabbo
+                frmBrowser.SetHabboInfo(.Username, .Sex, .Motto, .ID.ToString, .Figure, .RoomID)
+            End With
+        Catch ex As Exception
+            DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub btnMimic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetInfo.Click
+        Try
+            If CurrentHabbo Is Nothing Then Throw New Exception("User's data not found." & Environment.NewLine & "Make sure the user is still there or try reloading the room.")
+            With CurrentHabbo
+                frmBrowser.SetHabboInfo(.Username, .Sex, .Motto, .ID.ToString, .Figure, .RoomID)
+            End With
+        Catch ex As Exception
+            DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub btnMimicOption_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMimic.Click
+        If btnMimic.Text = "Start Mimic" Then
+            btnMimic.Text = "Stop Mimic"
+            frmBrowser.wbClient.Focus()
+        Else
+            btnMimic.Text = "Start Mimic"
+        End If
+    End Sub
+
+    Private Sub ButtonX1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMimicOption.Click
+        With frmMimicOptions
+            If .ShowInTaskbar Then
+                .Show()
+                .Focus()
+            Else
+                .ShowInTaskbar = True
+                .WindowState = FormWindowState.Normal
+            End If
+
+        End With
+    End Sub
+
+    Private Sub cmbHabbos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbHabbos.SelectedIndexChanged
+        CurrentHabbo = HabboList.Find(cmbHabbos.GetItemText(cmbHabbos.SelectedItem))
+        If btnMimic.Text = "Stop Mimic" Then btnMimic.Text = "Start Mimic"
+    End Sub
+
+    Private Sub HabboList_ItemAdded(ByVal Habbo As DiamondTool.Habbos.Habbo) Handles HabboList.ItemAdded
+        Dim Username As String = Habbo.Username
+        If Not cmbHabbos.Items.Contains(Username) Then
+            cmbHabbos.Items.Add(Username)
+        End If
+        If RoomTool.chkModerator.Checked AndAlso Username.ToUpper.StartsWith("MOD-") Then sckServer.SendData("BK" & "The moderator " & Username & " is in the room." & Chr1)
+        If Welcome.chkWelcomerON.Checked Then DiamondTool.Various.SendString(Welcome.txtWelcomer.Text.Replace("%USER%", Username), Welcome.chkWelcomerShout.Checked)
+
+        If cmbHabbos.Items.Count = 1 Then
+            cmbHabbos.SelectedItem = cmbHabbos.Items.Item(0)
+            btnGetInfo.Enabled = True
+        End If
+    End Sub
+
+    Private Sub HabboList_ItemRemoved(ByVal Habbo As DiamondTool.Habbos.Habbo) Handles HabboList.ItemRemoved
+        Dim Username As String = Habbo.Username
+
+        cmbHabbos.Items.Remove(Username)
+        If cmbHabbos.Items.Count > 0 AndAlso cmbHabbos.SelectedItem Is Nothing Then
+            If btnMimic.Text = "Stop Mimic" Then
+                btnMimic.Text = "Start Mimic"
+                If chkAlertIfExit.Checked Then sckServer.SendData("BK" & "The user " & Username & " is not in the room anymore." & Chr1)
+            End If
+            cmbHabbos.SelectedItem = cmbHabbos.Items.Item(0)
+        End If
+    End Sub
+End Class
