@@ -8,9 +8,9 @@ Public Class KeyChecker
         If ProgressBar1.Value >= ProgressBar1.Maximum Then
 
 
-            If Registrationkeyguard.WebBrowser1.ReadyState = WebBrowserReadyState.Complete Then
-                Registrationkeyguard.WebBrowser1.Document.GetElementById("element_0").SetAttribute("value", Registration.TextBox1.Text)
-                For Each b As HtmlElement In Registrationkeyguard.WebBrowser1.Document.All
+            If Register.WbKeySend.ReadyState = WebBrowserReadyState.Complete Then
+                Register.WbKeySend.Document.GetElementById("element_0").SetAttribute("value", Register.txtregkey.Text)
+                For Each b As HtmlElement In Register.WbKeySend.Document.All
                     If b.GetAttribute("Value") = "Login" Then
                         b.InvokeMember("Click")
                     End If
@@ -26,11 +26,11 @@ Public Class KeyChecker
 
         If ProgressBar1.Value = 20 Then
             If My.Computer.Network.IsAvailable = False Then
-                Registration.UseWaitCursor = False
+                Register.UseWaitCursor = False
                 DevComponents.DotNetBar.MessageBoxEx.EnableGlass = False
                 DevComponents.DotNetBar.MessageBoxEx.Show("Registration Failed", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Registration.Show()
-                Registration.Enabled = True
+                Register.Show()
+                Register.Enabled = True
                 Me.Close()
                 My.Settings.Registered = False
                 My.Settings.Save()

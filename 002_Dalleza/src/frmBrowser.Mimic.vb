@@ -1,14 +1,8 @@
-Public Class MimicTool
-    Inherits DevComponents.DotNetBar.Office2007Form
+Partial Public Class frmbrowser
 
-    Friend WithEvents sckServer As New DiamondTool.Connection.VMSocket
-    Friend WithEvents sckClient As New DiamondTool.Connection.VMSocket
-    Friend WithEvents HabboList As New DiamondTool.Habbos.HabboCollection
-    Dim CurrentHabbo As DiamondTool.Habbos.Habbo
+    Dim CurrentHabbo As Global.Dalleza.Dalleza.Tool.Habbos.Habbo
     Friend IDVL64, HotelDomain As String
     Private RoomID As UInteger
-    Friend ReadOnly Chr1 As Char = Convert.ToChar(1)
-    Friend ReadOnly Chr2 As Char = Convert.ToChar(2)
 
     Private Sub btnStartMimic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -20,7 +14,7 @@ Public Class MimicTool
     End Sub
 
     Private Sub MimicTool_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If My.Settings.Entered Then
+        If My.Settings.LogFormat64 Then
         Else
             Me.TitleText = "Mimic Tool (Trial Version)"
         End If
@@ -30,7 +24,7 @@ Public Class MimicTool
         Try
             If CurrentHabbo Is Nothing Then Throw New Exception("User's data not found." & Environment.NewLine & "Make sure the user is still there or try reloading the room.")
             With CurrentHabbo
-                frmBrowser.SetHabboInfo(.Username, .Sex, .Motto, .ID.ToString, .Figure, .RoomID)
+                Me.SetHabboInfo(.Username, .Sex, .Motto, .ID.ToString, .Figure, .RoomID)
             End With
         Catch ex As Exception
             DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -44,7 +38,7 @@ Public Class MimicTool
         Try
             If CurrentHabbo Is Nothing Then Throw New Exception("User's data not found." & Environment.NewLine & "Make sure the user is still there or try reloading the room.")
             With CurrentHabbo
-                frmBrowser.SetHabboInfo(.Username, .Sex, .Motto, .ID.ToString, .Figure, .RoomID)
+                Me.SetHabboInfo(.Username, .Sex, .Motto, .ID.ToString, .Figure, .RoomID)
             End With
         Catch ex As Exception
             DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -58,7 +52,7 @@ Public Class MimicTool
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMimic.Click
         If btnMimic.Text = "Start Mimic" Then
             btnMimic.Text = "Stop Mimic"
-            frmBrowser.wbClient.Focus()
+            Me.wbClient.Focus()
         Else
             btnMimic.Text = "Start Mimic"
         End If
@@ -82,13 +76,13 @@ Public Class MimicTool
         If btnMimic.Text = "Stop Mimic" Then btnMimic.Text = "Start Mimic"
     End Sub
 
-    Private Sub HabboList_ItemAdded(ByVal Habbo As DiamondTool.Habbos.Habbo) Handles HabboList.ItemAdded
+    Private Sub HabboList_ItemAdded(ByVal Habbo As Global.Dalleza.Dalleza.Tool.Habbos.Habbo) Handles HabboList.ItemAdded
         Dim Username As String = Habbo.Username
         If Not cmbHabbos.Items.Contains(Username) Then
             cmbHabbos.Items.Add(Username)
         End If
-        If RoomTool.chkModerator.Checked AndAlso Username.ToUpper.StartsWith("MOD-") Then sckServer.SendData("BK" & "The moderator " & Username & " is in the room." & Chr1)
-        If Welcome.chkWelcomerON.Checked Then DiamondTool.Various.SendString(Welcome.txtWelcomer.Text.Replace("%USER%", Username), Welcome.chkWelcomerShout.Checked)
+        If chkModerator.Checked AndAlso Username.ToUpper.StartsWith("MOD-") Then sckServer.SendData("BK" & "The moderator " & Username & " is in the room." & Chr1)
+        If Welcome.chkWelcomerON.Checked Then Global.Dalleza.Dalleza.Tool.Various.SendString(Welcome.txtWelcomer.Text.Replace("%USER%", Username), Welcome.chkWelcomerShout.Checked)
 
         If cmbHabbos.Items.Count = 1 Then
             cmbHabbos.SelectedItem = cmbHabbos.Items.Item(0)
@@ -96,7 +90,7 @@ Public Class MimicTool
         End If
     End Sub
 
-    Private Sub HabboList_ItemRemoved(ByVal Habbo As DiamondTool.Habbos.Habbo) Handles HabboList.ItemRemoved
+    Private Sub HabboList_ItemRemoved(ByVal Habbo As Global.Dalleza.Dalleza.Tool.Habbos.Habbo) Handles HabboList.ItemRemoved
         Dim Username As String = Habbo.Username
 
         cmbHabbos.Items.Remove(Username)

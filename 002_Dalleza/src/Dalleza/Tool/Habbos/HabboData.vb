@@ -1,4 +1,4 @@
-Namespace DiamondTool.Habbos
+Namespace Dalleza.Tool.Habbos
 
     Friend Class HabboData
         Private _Habbo As Habbo

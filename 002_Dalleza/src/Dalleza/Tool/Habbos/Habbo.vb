@@ -1,4 +1,4 @@
-Namespace DiamondTool.Habbos
+Namespace Dalleza.Tool.Habbos
 
     Friend Class Habbo
         Private Packet As String

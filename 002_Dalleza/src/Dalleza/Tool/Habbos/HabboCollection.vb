@@ -1,6 +1,5 @@
-Imports Jeax.Habbo.Encoding
 
-Namespace DiamondTool.Habbos
+Namespace Dalleza.Tool.Habbos
 
     ''' <summary>
     ''' Collection object of Habbo objects.

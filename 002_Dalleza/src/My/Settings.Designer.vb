@@ -78,7 +78,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("7")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
         Public Property HotelDomain() As Integer
             Get
                 Return CType(Me("HotelDomain"),Integer)
@@ -219,6 +219,66 @@ Namespace My
                 Me("Entered") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property LogFormat64() As Boolean
+            Get
+                Return CType(Me("LogFormat64"),Boolean)
+            End Get
+            Set
+                Me("LogFormat64") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property Registered() As Boolean
+            Get
+                Return CType(Me("Registered"),Boolean)
+            End Get
+            Set
+                Me("Registered") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property AutoLogin() As Boolean
+            Get
+                Return CType(Me("AutoLogin"),Boolean)
+            End Get
+            Set
+                Me("AutoLogin") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property DomainCheck() As String
+            Get
+                Return CType(Me("DomainCheck"),String)
+            End Get
+            Set
+                Me("DomainCheck") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property LogFormat32() As Integer
+            Get
+                Return CType(Me("LogFormat32"),Integer)
+            End Get
+            Set
+                Me("LogFormat32") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
@@ -230,9 +290,9 @@ Namespace My
     Friend Module MySettingsProperty
         
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-        Friend ReadOnly Property Settings() As Global.Diamond.My.MySettings
+        Friend ReadOnly Property Settings() As Global.Dalleza.My.MySettings
             Get
-                Return Global.Diamond.My.MySettings.Default
+                Return Global.Dalleza.My.MySettings.Default
             End Get
         End Property
     End Module

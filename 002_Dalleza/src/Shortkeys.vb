@@ -1,0 +1,2 @@
+Public Class Shortkeys
+End Class

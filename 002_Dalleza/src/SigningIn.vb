@@ -1,0 +1,2 @@
+Public Class SigningIn
+End Class
