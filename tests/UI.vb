@@ -4,7 +4,13 @@ Imports System.Threading
 ''' Runs test steps on one UI thread with a message loop, as the program's own forms run: the VB
 ''' default form instances belong to that thread, and timers, Invoke and modal boxes work there.
 ''' </summary>
-Public Module UI
+Friend Module UI
+    ''' <summary>The program's default form instances (those of the thread that reads them: the UI thread).</summary>
+    Friend ReadOnly Property Forms As Global.Dalleza.My.MyProject.MyForms
+        Get
+            Return Global.Dalleza.My.MyProject.Forms
+        End Get
+    End Property
     Private Loop_ As Thread
     Private Host As Control
     Private ReadOnly Ready As New ManualResetEvent(False)
@@ -25,24 +31,24 @@ Public Module UI
     End Sub
 
     ''' <summary>Runs the step on the UI thread and waits for it.</summary>
-    Public Function Run(Of T)(ByVal Step_ As Func(Of T)) As T
+    Friend Function Run(Of T)(ByVal Step_ As Func(Of T)) As T
         EnsureLoop()
         Return CType(Host.Invoke(Step_), T)
     End Function
 
-    Public Sub Run(ByVal Step_ As Action)
+    Friend Sub Run(ByVal Step_ As Action)
         EnsureLoop()
         Host.Invoke(Step_)
     End Sub
 
     ''' <summary>Starts the step on the UI thread without waiting (for steps that open a modal box).</summary>
-    Public Sub Post(ByVal Step_ As Action)
+    Friend Sub Post(ByVal Step_ As Action)
         EnsureLoop()
         Host.BeginInvoke(Step_)
     End Sub
 
     ''' <summary>Waits until the condition, read on the UI thread, holds.</summary>
-    Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 20)
+    Friend Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 20)
         Dim Until_ As Date = Date.Now.AddSeconds(Seconds)
         While Not Run(Condition)
             If Date.Now > Until_ Then Throw New TimeoutException("Condition not met in time.")
@@ -53,7 +59,7 @@ Public Module UI
     ''' <summary>
     ''' Waits for a message box (Mono's MessageBoxForm), returns its text and closes it with the given answer.
     ''' </summary>
-    Public Function TakeMessage(Optional ByVal Answer As DialogResult = DialogResult.OK) As String
+    Friend Function TakeMessage(Optional ByVal Answer As DialogResult = DialogResult.OK) As String
         Dim Box As Form = Nothing
         WaitFor(Function()
                     Box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(F) F.GetType.Name = "MessageBoxForm")
