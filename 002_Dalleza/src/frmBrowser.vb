@@ -24,6 +24,11 @@ Partial Public Class frmbrowser
     Friend WithEvents HabboList As New Global.Dalleza.Dalleza.Tool.Habbos.HabboCollection
 
     ''' <summary>
+    ''' What the game client says before sckClient has connected; sckClient_Connected sends it on.
+    ''' </summary>
+    Private Waiting As String = ""
+
+    ''' <summary>
     ''' The server's packets the main window reads, each ending with Chr1: the users in the room
     ''' (HabboCollection's form), a user leaving (the room index as text), the room entered
     ''' (model and room ID as text), the user sent out of the room, and chat.
@@ -91,11 +96,14 @@ Partial Public Class frmbrowser
     ''' </summary>
     Private Sub sckServer_Connected(ByVal RemoteIP As String) Handles sckServer.Connected
         If frmPackets.chkSCKServer.Checked Then frmPackets.AsyncHighlightServer("sckServer is connected.")
+        Waiting = ""
         sckClient.Connect(txtHost.Text, CInt(txtPort.Text))
     End Sub
 
     Private Sub sckClient_Connected(ByVal RemoteIP As String) Handles sckClient.Connected
         If frmPackets.chkSCKClient.Checked Then frmPackets.AsyncHighlightClient("sckClient is connected.")
+        sckClient.SendData(Waiting)
+        Waiting = ""
     End Sub
 
     Private Sub sckServer_Disconnected(ByVal RemoteIP As String) Handles sckServer.Disconnected
@@ -116,7 +124,7 @@ Partial Public Class frmbrowser
     Private Sub sckServer_DataArrival(ByVal Data As String) Handles sckServer.DataArrival
         Data = ApplyFilters(Data)
         If frmPackets.chkSCKServer.Checked Then frmPackets.AsyncHighlightServer("Client says (" & sckServer.RemoteIP & "): " & Data)
-        If sckClient.IsConnected Then sckClient.SendData(Data)
+        If sckClient.IsConnected AndAlso Waiting = "" Then sckClient.SendData(Data) Else Waiting &= Data
     End Sub
 
     ''' <summary>
