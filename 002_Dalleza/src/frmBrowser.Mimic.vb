@@ -72,6 +72,8 @@ Partial Public Class frmbrowser
     End Sub
 
     Private Sub cmbHabbos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbHabbos.SelectedIndexChanged
+        ' Mono raises this when the chosen user is removed; HabboList_ItemRemoved handles that case.
+        If cmbHabbos.SelectedItem Is Nothing Then Return
         CurrentHabbo = HabboList.Find(cmbHabbos.GetItemText(cmbHabbos.SelectedItem))
         If btnMimic.Text = "Stop Mimic" Then btnMimic.Text = "Start Mimic"
     End Sub

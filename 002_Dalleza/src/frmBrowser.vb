@@ -41,6 +41,7 @@ Partial Public Class frmbrowser
         MessageBoxEx.EnableGlass = False
         SigningIn.Close()
         frmlogin.Hide()
+        frmMimicOptions.Show()
     End Sub
 
     Private Sub frmbrowser_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -56,7 +57,7 @@ Partial Public Class frmbrowser
         If sender Is mnuChatShortcuts Then ChatShortcuts.Show()
         If sender Is mnuRareValues Then RareValues.Show()
         If sender Is mnuAccountCreator Then AccountCreator.Show()
-        If sender Is mnuMimicOptions Then frmMimicOptions.Show()
+        If sender Is mnuMimicOptions Then btnMimicOption.PerformClick()
         If sender Is mnuWelcome Then Welcome.Show()
         If sender Is mnuChatbox Then chatbox.Show()
         If sender Is mnuAltKeys Then AltKeys.Show()
@@ -133,10 +134,10 @@ Partial Public Class frmbrowser
     Private Sub sckClient_DataArrival(ByVal Data As String) Handles sckClient.DataArrival
         Data = ApplyFilters(Data)
         If frmPackets.chkSCKClient.Checked Then frmPackets.AsyncHighlightClient("Server says (" & sckClient.RemoteIP & "): " & Data)
+        If sckServer.IsConnected Then sckServer.SendData(Data)
         For Each Packet As String In Data.Split(Chr1)
             If Packet.Length >= 2 Then ReadServerPacket(Packet.Substring(0, 2), Packet.Substring(2))
         Next
-        If sckServer.IsConnected Then sckServer.SendData(Data)
     End Sub
 
     ''' <summary>

@@ -37,7 +37,10 @@ Public Class frmHabboInfo
                 Dim request As Net.WebRequest = _
                     Net.WebRequest.Create("http://habbo" & HotelDomain.ToString & "/habbo-imaging/avatarimage?user=" & Me.txtUsername.Text & "&direction=" & i & "&head_direction=" & i & "&size=l")
 
-                Me.Images.Add(Bitmap.FromStream(request.GetResponse.GetResponseStream))
+                ' Each response is closed, or the connections run out after the first two images.
+                Using Response As Net.WebResponse = request.GetResponse
+                    Me.Images.Add(Bitmap.FromStream(Response.GetResponseStream))
+                End Using
 
             Next
             ' Controls may only be touched on the UI thread, so the result goes through Invoke;
