@@ -53,6 +53,11 @@ Friend Class GameLink
         Read(Server, Nothing)
         Server.Close()
         Game.Stop()
-        UI.Run(Sub() Forms.frmbrowser.sckServer.Close())
+        UI.Run(Sub()
+                   Forms.frmbrowser.sckServer.Close()
+                   Forms.frmbrowser.Hide()
+                   Forms.frmPackets.Hide()
+                   Forms.frmMimicOptions.Hide()
+               End Sub)
     End Sub
 End Class

@@ -3,6 +3,7 @@ Public Class RelayTests
     <Fact>
     Public Sub RelayCarriesAndLogsBothWaysAndListensAgainAfterTheClientLeaves()
         Using Link As New GameLink("@Ahello")
+            Assert.Equal("Dalleza (Trial Version)", UI.Run(Function() Forms.frmbrowser.TitleText))
             Assert.Equal("@Ahello", GameLink.Read(Link.Server, "@Ahello"))
             GameLink.Send(Link.Server, "@Bwelcome")
             Assert.Equal("@Bwelcome", GameLink.Read(Link.Client, "@Bwelcome"))
@@ -72,6 +73,7 @@ Public Class RelayTests
                                 Again.Show()
                                 Dim Item = Again.lstFilters.Items(0)
                                 Again.Dispose()
+                                Forms.frmPackets.Hide()
                                 Return {Item.Text, Item.SubItems(1).Text}
                             End Function)
         File.Delete(AppDomain.CurrentDomain.BaseDirectory & "filters.dat")
@@ -100,6 +102,7 @@ Public Class RelayTests
                 End Sub)
         Assert.Equal("Do you really want to clean the packet log?", UI.TakeMessage(DialogResult.Yes))
         Assert.DoesNotContain("find me", UI.Run(Function() Forms.frmPackets.rtbSCKServer.Text))
+        UI.Run(Sub() Forms.frmPackets.Hide())
     End Sub
 
 End Class

@@ -16,7 +16,7 @@ Partial Public Class frmbrowser
     Private Sub MimicTool_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If My.Settings.LogFormat64 Then
         Else
-            Me.TitleText = "Mimic Tool (Trial Version)"
+            gbMimic.Text = "Mimic Tool (Trial Version)"
         End If
     End Sub
 

@@ -32,7 +32,7 @@ Partial Public Class frmbrowser
 
     Private Sub RoomTool_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not CBool(My.Settings.LogFormat64) Then
-            Me.TitleText = "Room Tool (Trial Version)"
+            gbRoom.Text = "Room Tool (Trial Version)"
         End If
     End Sub
 End Class

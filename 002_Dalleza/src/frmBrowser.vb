@@ -47,7 +47,9 @@ Partial Public Class frmbrowser
     Private Sub frmbrowser_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         sckServer.Close()
         sckClient.Close()
-        Application.Exit()
+        ' Application.Exit would be cancelled by frmPackets and frmMimicOptions, which only hide when closed.
+        My.Settings.Save()
+        End
     End Sub
 
     Private Sub mnuScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPackets.Click, mnuRoomRaider.Click, mnuEncodeDecode.Click, mnuChatShortcuts.Click, mnuRareValues.Click, mnuAccountCreator.Click, mnuMimicOptions.Click, mnuWelcome.Click, mnuChatbox.Click, mnuAltKeys.Click, mnuOptions.Click, mnuUpgradeInfo.Click, mnuPaymentMethods.Click
