@@ -41,6 +41,7 @@ Partial Public Class frmbrowser
         MessageBoxEx.EnableGlass = False
         SigningIn.Close()
         frmlogin.Hide()
+        ' Shown minimized and off the taskbar (its designer) so mimic.dat's filters apply; btnMimicOption restores it.
         frmMimicOptions.Show()
     End Sub
 
