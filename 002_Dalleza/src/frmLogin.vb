@@ -78,6 +78,7 @@ Public Class frmlogin
                 .IDVL64 = Encode(Loader.ID, EncodingScheme.VL64)
                 .HotelDomain = Loader.HotelDomain
                 .wbClient.Navigate(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\loader.htm")
+                .Show()
             End With
 
         Catch ex As Exception
