@@ -1,6 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-
 ''' <summary>
 ''' A private hotel stand-in (stubs/hotel) for one test: `Using H As New Hotel("1.0.0.0")`. It serves a copy of
 ''' stubs/hotel/www (version.txt replaced by the version given), runs the game server on 127.0.0.2:GamePort
@@ -31,7 +28,7 @@ Public Class Hotel
         Server.Start()
         Server.BeginOutputReadLine()
         UI.WaitFor(Function() Output.Contains("Hotel ready"))
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & HttpPort)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & HttpPort)
     End Sub
 
     Public ReadOnly Property Output As String
@@ -43,14 +40,14 @@ Public Class Hotel
     End Property
 
     Private Shared Function FreePort() As Integer
-        Dim L As New TcpListener(IPAddress.Loopback, 0)
+        Dim L As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         L.Start()
-        FreePort = CType(L.LocalEndpoint, IPEndPoint).Port
+        FreePort = CType(L.LocalEndpoint, Net.IPEndPoint).Port
         L.Stop()
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        WebRequest.DefaultWebProxy = Nothing
+        Net.WebRequest.DefaultWebProxy = Nothing
         Server.Kill()
         Server.WaitForExit()
         Directory.Delete(Folder, True)

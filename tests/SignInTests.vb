@@ -1,4 +1,3 @@
-Imports System.Net.Sockets
 Imports Dalleza.My
 
 Public Class SignInTests
@@ -33,26 +32,29 @@ Public Class SignInTests
         Using H As New Hotel
             File.Delete(Loader)
             SignIn("tester@hotel.example", "secret")
-            UI.WaitFor(Function() Forms.frmbrowser.Visible)
-            UI.Run(Sub()
-                       With Forms.frmbrowser
-                           Assert.Equal("127.0.0.2", .txtHost.Text)
-                           Assert.Equal(H.GamePort.ToString, .txtPort.Text)
-                           Assert.StartsWith("ST-", .txtSSOTicket.Text)
-                           Assert.Equal("http://images.habbo.com/client/Habbo.swf", .txtSWF.Text)
-                           Assert.Equal(".com", .HotelDomain)
-                           Assert.False(Forms.frmlogin.Visible OrElse Application.OpenForms.OfType(Of Global.Dalleza.SigningIn).Any)
-                       End With
-                   End Sub)
-            Assert.Contains("connection.info.host=127.0.0.1", File.ReadAllText(Loader))
-            Assert.Throws(Of SocketException)(Sub() Call New TcpListener(Net.IPAddress.Loopback, H.GamePort).Start())
-            MySettings.Default.Reload()
-            Assert.Equal("tester@hotel.example", MySettings.Default.Mail)
-            UI.Run(Sub()
-                       Forms.frmbrowser.sckServer.Close()
-                       Forms.frmbrowser = Nothing
-                       Forms.frmlogin = Nothing
-                   End Sub)
+            Try
+                UI.WaitFor(Function() Forms.frmbrowser.Visible)
+                UI.Run(Sub()
+                           With Forms.frmbrowser
+                               Assert.Equal("127.0.0.2", .txtHost.Text)
+                               Assert.Equal(H.GamePort.ToString, .txtPort.Text)
+                               Assert.StartsWith("ST-", .txtSSOTicket.Text)
+                               Assert.Equal("http://images.habbo.com/client/Habbo.swf", .txtSWF.Text)
+                               Assert.Equal(".com", .HotelDomain)
+                               Assert.False(Forms.frmlogin.Visible OrElse Application.OpenForms.OfType(Of Global.Dalleza.SigningIn).Any)
+                           End With
+                       End Sub)
+                Assert.Contains("connection.info.host=127.0.0.1", File.ReadAllText(Loader))
+                Assert.Throws(Of Net.Sockets.SocketException)(Sub() Call New Net.Sockets.TcpListener(Net.IPAddress.Loopback, H.GamePort).Start())
+                MySettings.Default.Reload()
+                Assert.Equal("tester@hotel.example", MySettings.Default.Mail)
+            Finally
+                UI.Run(Sub()
+                           Forms.frmbrowser.sckServer.Close()
+                           Forms.frmbrowser = Nothing
+                           Forms.frmlogin = Nothing
+                       End Sub)
+            End Try
         End Using
     End Sub
 
