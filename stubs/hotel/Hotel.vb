@@ -37,7 +37,13 @@ Module Hotel
     Private Sub Accept(ByVal Listener As TcpListener, ByVal Serve As Action(Of TcpClient))
         Do
             Dim Client As TcpClient = Listener.AcceptTcpClient
-            Dim T As New Thread(Sub() Serve(Client))
+            Dim T As New Thread(Sub()
+                                    Try
+                                        Serve(Client)
+                                    Catch ex As Exception
+                                        Console.WriteLine("Dropped a connection: " & ex.Message)
+                                    End Try
+                                End Sub)
             T.IsBackground = True
             T.Start()
         Loop
