@@ -48,6 +48,11 @@ Friend Class GameLink
         Return Got
     End Function
 
+    ''' <summary>Waits until the message box just answered is gone: the code that showed it has gone on.</summary>
+    Friend Shared Sub Answered()
+        UI.WaitFor(Function() Not Application.OpenForms.Cast(Of Form).Any(Function(F) F.GetType.Name = "MessageBoxForm"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Client.Close()
         Read(Server, Nothing)
@@ -55,7 +60,7 @@ Friend Class GameLink
         Game.Stop()
         UI.Run(Sub()
                    Forms.frmbrowser.sckServer.Close()
-                   Forms.frmbrowser.Hide()
+                   Forms.frmbrowser = Nothing
                    Forms.frmPackets.Hide()
                    Forms.frmMimicOptions.Hide()
                End Sub)

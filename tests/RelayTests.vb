@@ -37,18 +37,21 @@ Public Class RelayTests
                    Forms.frmPackets.lstFilters.Items(1).Checked = False
                    Forms.frmPackets.tbcPackets.SelectedTab = Forms.frmPackets.tbPacketlogger
                End Sub)
-        Using Link As New GameLink("@Acat red")
-            Assert.Equal("@Adog red", GameLink.Read(Link.Server, "red"))
-            GameLink.Send(Link.Server, "@Bred cat")
-            Assert.Equal("@Bred dog", GameLink.Read(Link.Client, "dog"))
-            UI.Run(Sub()
-                       Forms.frmPackets.lstFilters.Items.Clear()
-                       Forms.frmPackets.chkConvert.Checked = True
-                       Forms.frmPackets.txtSendClient.Text = "@Chi{2}there{1}"
-                       Forms.frmPackets.btnSendClient.PerformClick()
-                   End Sub)
-            Assert.Equal("@Chi" & Chr(2) & "there" & Chr(1), GameLink.Read(Link.Client, Chr(1)))
-        End Using
+        Try
+            Using Link As New GameLink("@Acat red")
+                Assert.Equal("@Adog red", GameLink.Read(Link.Server, "red"))
+                GameLink.Send(Link.Server, "@Bred cat")
+                Assert.Equal("@Bred dog", GameLink.Read(Link.Client, "dog"))
+                UI.Run(Sub()
+                           Forms.frmPackets.chkConvert.Checked = True
+                           Forms.frmPackets.txtSendClient.Text = "@Chi{2}there{1}"
+                           Forms.frmPackets.btnSendClient.PerformClick()
+                       End Sub)
+                Assert.Equal("@Chi" & Chr(2) & "there" & Chr(1), GameLink.Read(Link.Client, Chr(1)))
+            End Using
+        Finally
+            UI.Run(Sub() Forms.frmPackets.lstFilters.Items.Clear())
+        End Try
     End Sub
 
     <Fact>
@@ -66,18 +69,24 @@ Public Class RelayTests
                     Forms.frmPackets.btnAdd.PerformClick()
                     Forms.frmPackets.btnSave.PerformClick()
                 End Sub)
-        Assert.Equal("Saved successfully!", UI.TakeMessage())
-        Dim Loaded = UI.Run(Function()
-                                Forms.frmPackets.lstFilters.Items.Clear()
-                                Dim Again As New frmPackets
-                                Again.Show()
-                                Dim Item = Again.lstFilters.Items(0)
-                                Again.Dispose()
-                                Forms.frmPackets.Hide()
-                                Return {Item.Text, Item.SubItems(1).Text}
-                            End Function)
-        File.Delete(AppDomain.CurrentDomain.BaseDirectory & "filters.dat")
-        Assert.Equal({"@Aold", "@Anew" & Chr(1)}, Loaded)
+        Try
+            Assert.Equal("Saved successfully!", UI.TakeMessage())
+            GameLink.Answered()
+            Dim Loaded = UI.Run(Function()
+                                    Dim Again As New frmPackets
+                                    Again.Show()
+                                    Dim Item = Again.lstFilters.Items(0)
+                                    Again.Dispose()
+                                    Return {Item.Text, Item.SubItems(1).Text}
+                                End Function)
+            Assert.Equal({"@Aold", "@Anew" & Chr(1)}, Loaded)
+        Finally
+            File.Delete(AppDomain.CurrentDomain.BaseDirectory & "filters.dat")
+            UI.Run(Sub()
+                       Forms.frmPackets.lstFilters.Items.Clear()
+                       Forms.frmPackets.Hide()
+                   End Sub)
+        End Try
     End Sub
 
     <Fact>
@@ -101,6 +110,7 @@ Public Class RelayTests
                     Forms.frmPackets.btnCleanServer.PerformClick()
                 End Sub)
         Assert.Equal("Do you really want to clean the packet log?", UI.TakeMessage(DialogResult.Yes))
+        GameLink.Answered()
         Assert.DoesNotContain("find me", UI.Run(Function() Forms.frmPackets.rtbSCKServer.Text))
         UI.Run(Sub() Forms.frmPackets.Hide())
     End Sub

@@ -52,7 +52,6 @@ Public Class RoomTests
             GameLink.Send(Link.Server, Users(("Alice", 1, 3), ("Bob", 2, 4)))
             UI.WaitFor(Function() Forms.frmbrowser.cmbHabbos.Items.Count = 2)
             UI.Run(Sub()
-                       Forms.frmMimicOptions.Show() ' as frmbrowser_Load does (other tests hide it)
                        Forms.frmbrowser.btnMimicOption.PerformClick()
                        Forms.frmMimicOptions.txtOld.Text = "hello"
                        Forms.frmMimicOptions.txtNew.Text = "bye"
@@ -136,6 +135,7 @@ Public Class RoomTests
                         Forms.frmbrowser.btnVisit.PerformClick()
                     End Sub)
             Assert.Equal("You have to write an ID.", UI.TakeMessage())
+            GameLink.Answered()
             UI.Run(Sub()
                        Forms.frmbrowser.txtRoomID.Text = "77"
                        Forms.frmbrowser.btnVisit.PerformClick()
