@@ -36,15 +36,19 @@ Public Class Register
         End Try
 
         Dim HWIDT As String = String.Empty
-        Dim mc As New System.Management.ManagementClass("win32_processor")
-        Dim moc As System.Management.ManagementObjectCollection = mc.GetInstances()
+        ' WMI (win32_processor) is not implemented under Mono: there the HWID stays blank and the form still opens.
+        Try
+            Dim mc As New System.Management.ManagementClass("win32_processor")
+            Dim moc As System.Management.ManagementObjectCollection = mc.GetInstances()
 
-        For Each mo As System.Management.ManagementObject In moc
-            If HWIDT = "" Then
-                HWIDT = mo.Properties("processorID").Value.ToString()
-                Exit For
-            End If
-        Next
+            For Each mo As System.Management.ManagementObject In moc
+                If HWIDT = "" Then
+                    HWIDT = mo.Properties("processorID").Value.ToString()
+                    Exit For
+                End If
+            Next
+        Catch ex As Exception
+        End Try
         textboxHWID.Text = HWIDT
         txtregkey.Focus()
     End Sub

@@ -122,6 +122,13 @@ Namespace DevComponents.DotNetBar.Controls
                 If index >= 0 Then SelectedIndex = index Else MyBase.Text = value
             End Set
         End Property
+
+        ''' <summary>Draws each item as its text (the designers set DrawMode OwnerDrawFixed, as DotNetBar draws its own list).</summary>
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     Public Class ProgressBarX

@@ -1,0 +1,135 @@
+''' <summary>
+''' The remaining screens: chat shortcuts, rare values, options, the key screen, the account creator's
+''' save, the older updater, and every other screen opened from its caller.
+''' </summary>
+Public Class ScreenTests
+
+    ''' <summary>The kinds of form on screen.</summary>
+    Private Shared Function Shown() As HashSet(Of String)
+        Return UI.Run(Function() New HashSet(Of String)(Application.OpenForms.Cast(Of Form).Where(Function(F) F.Visible).Select(Function(F) F.GetType.Name)))
+    End Function
+
+    <Fact>
+    Public Sub ChatShortcutsShowsTheMeaningOfBRB()
+        UI.Run(Sub()
+                   Forms.frmbrowser.mnuChatShortcuts.PerformClick()
+                   Forms.ChatShortcuts.ComboBox1.SelectedItem = "BRB"
+               End Sub)
+        Assert.Equal("Be right back", UI.Run(Function() Forms.ChatShortcuts.Label2.Text))
+        UI.Run(Sub() Forms.ChatShortcuts.Close())
+    End Sub
+
+    <Fact>
+    Public Sub RareValuesShowsThronesPriceAndPicture()
+        Using H As New Hotel()
+            UI.Run(Sub() Forms.frmbrowser.mnuRareValues.PerformClick())
+            Assert.Equal("425", UI.Run(Function() Forms.RareValues.TxtPrice.Text))
+            Assert.Equal(New Drawing.Size(64, 110), UI.Run(Function() Forms.RareValues.RareImage.Image.Size))
+            Assert.Contains("/cache/rare_values/images/large/throne.gif -> 200 OK", H.Output)
+            UI.Run(Sub() Forms.RareValues.Close())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OptionsAutoSignInSurvivesASettingsReload()
+        UI.Run(Sub()
+                   Global.Dalleza.My.MySettings.Default.AutoLogin = False
+                   Forms.Options.Show()
+                   Forms.Options.CheckBoxX1.Checked = True
+               End Sub)
+        Assert.True(New Global.Dalleza.My.MySettings().AutoLogin)
+        UI.Run(Sub()
+                   Forms.Options.CheckBoxX1.Checked = False
+                   Forms.Options.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AWrongKeyIsRefused()
+        Using New Hotel()
+            UI.Run(Sub() Forms.TrialWait.Show())
+            UI.Post(Sub() Forms.TrialWait.btnRegister.PerformClick())
+            Assert.Equal("A Valid IP Address Is Required To Activate!", UI.TakeMessage())
+            UI.WaitFor(Function() Forms.Register.Visible)
+            UI.Run(Sub() Forms.Register.txtregkey.SelectedText = "1111-2222-3333-4444-5555-6666x")
+            Assert.Equal("1111-2222-3333-4444-5555-6666", UI.Run(Function() Forms.Register.txtregkey.Text))
+            UI.Run(Sub() Forms.Register.ButtonX1.PerformClick())
+            Assert.Equal("Registration Key Incorrect", UI.TakeMessage())
+            Assert.False(UI.Run(Function() Global.Dalleza.My.MySettings.Default.LogFormat64))
+            UI.Run(Sub()
+                       Forms.Register.Close()
+                       Forms.TrialWait.Close()
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountBrowserSavesTheMailAndPassword()
+        Dim Saved As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N") & ".txt")
+        UI.Run(Sub()
+                   Forms.frmbrowser.mnuAccountCreator.PerformClick()
+                   Forms.AccountCreator.TxtEmail.Text = "someone@mail.example"
+                   Forms.AccountCreator.TxtPassword.Text = "secret123"
+               End Sub)
+        UI.WaitFor(Function() Forms.AccountCreator.BtnCreate.Enabled)
+        UI.Run(Sub() Forms.AccountBrowser.Show())
+        UI.Post(Sub() Forms.AccountBrowser.ButtonX3.PerformClick())
+        Dim Dialog As Form = Nothing
+        UI.WaitFor(Function()
+                       Dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(F) F.Text = "Save As")
+                       Return Dialog IsNot Nothing
+                   End Function)
+        UI.Run(Sub()
+                   Dim Controls = Dialog.Controls.Cast(Of Control)()
+                   Controls.OfType(Of ComboBox).First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Saved
+                   Controls.OfType(Of Button).First(Function(B) B.Text = "Save").PerformClick()
+               End Sub)
+        UI.WaitFor(Function() Not Dialog.Visible)
+        UI.Run(Sub()
+                   Forms.AccountBrowser.Close()
+                   Forms.AccountCreator.Close()
+               End Sub)
+        Assert.Equal({"someone@mail.example", "secret123"}, File.ReadAllLines(Saved))
+        File.Delete(Saved)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateFindsTheLatestVersionAndGoesOnToTrialWait()
+        Using New Hotel()
+            UI.Run(Sub() Forms.Update.Show())
+            UI.WaitFor(Function() Forms.TrialWait.Visible)
+            Assert.Equal("You Have The Latest Version", UI.Run(Function() Forms.Update.Label1.Text))
+            UI.Run(Sub()
+                       Forms.Update.Close()
+                       Forms.TrialWait.Close()
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EveryOtherScreenOpensFromItsCaller()
+        Using New Hotel()
+            UI.Run(Sub()
+                       For Each Item In {Forms.frmbrowser.mnuAltKeys, Forms.frmbrowser.mnuChatbox, Forms.frmbrowser.mnuUpgradeInfo, Forms.frmbrowser.mnuRareValues}
+                           Item.PerformClick()
+                       Next
+                       Forms.Options.Show()
+                       Forms.Options.ButtonX2.PerformClick()
+                       Forms.RareValues.BtnMissing.PerformClick()
+                       Forms.TrialAlert.btnUpgrade.PerformClick()
+                       Forms.TrialWait.Show()
+                       Forms.TrialWait.btnPayment.PerformClick()
+                       Forms.RareExtra.Show()
+                       Forms.Form1.Show()
+                       Forms.KeyChecker.Show()
+                   End Sub)
+            UI.WaitFor(Function() Forms.Sucess.Visible AndAlso Not Forms.TrialWait.Visible)
+            Assert.Superset(New HashSet(Of String)({"AltKeys", "chatbox", "Form1", "forum", "Options", "Payment_Methods", "RareExtra", "RareValues", "Sucess", "UpgradeInfo"}), Shown())
+            UI.Run(Sub()
+                       For Each F As Form In {Forms.AltKeys, Forms.chatbox, Forms.Form1, Forms.forum, Forms.Options, Forms.Payment_Methods, Forms.RareExtra, Forms.RareValues, Forms.Sucess, Forms.UpgradeInfo}
+                           F.Close()
+                       Next
+                   End Sub)
+        End Using
+    End Sub
+End Class
