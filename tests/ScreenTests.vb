@@ -4,11 +4,6 @@
 ''' </summary>
 Public Class ScreenTests
 
-    ''' <summary>The kinds of form on screen.</summary>
-    Private Shared Function Shown() As HashSet(Of String)
-        Return UI.Run(Function() New HashSet(Of String)(Application.OpenForms.Cast(Of Form).Where(Function(F) F.Visible).Select(Function(F) F.GetType.Name)))
-    End Function
-
     <Fact>
     Public Sub ChatShortcutsShowsTheMeaningOfBRB()
         UI.Run(Sub()
@@ -107,6 +102,16 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub UpdateReportsABlankVersionAsNoConnection()
+        Using New Hotel("")
+            UI.Run(Sub() Forms.Update.Show())
+            UI.WaitFor(Function() Forms.Update.TitleText = "Update - Failed!")
+            Assert.StartsWith("Cannot Connect To Update Server", UI.Run(Function() Forms.Update.Label1.Text))
+            UI.Run(Sub() Forms.Update.Close())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EveryOtherScreenOpensFromItsCaller()
         Using New Hotel()
             UI.Run(Sub()
@@ -124,7 +129,8 @@ Public Class ScreenTests
                        Forms.KeyChecker.Show()
                    End Sub)
             UI.WaitFor(Function() Forms.Sucess.Visible AndAlso Not Forms.TrialWait.Visible)
-            Assert.Superset(New HashSet(Of String)({"AltKeys", "chatbox", "Form1", "forum", "Options", "Payment_Methods", "RareExtra", "RareValues", "Sucess", "UpgradeInfo"}), Shown())
+            Dim Shown = UI.Run(Function() New HashSet(Of String)(Application.OpenForms.Cast(Of Form).Where(Function(F) F.Visible).Select(Function(F) F.GetType.Name)))
+            Assert.Superset(New HashSet(Of String)({"AltKeys", "chatbox", "Form1", "forum", "Options", "Payment_Methods", "RareExtra", "RareValues", "Sucess", "UpgradeInfo"}), Shown)
             UI.Run(Sub()
                        For Each F As Form In {Forms.AltKeys, Forms.chatbox, Forms.Form1, Forms.forum, Forms.Options, Forms.Payment_Methods, Forms.RareExtra, Forms.RareValues, Forms.Sucess, Forms.UpgradeInfo}
                            F.Close()
