@@ -24,6 +24,11 @@ Partial Public Class frmbrowser
     Friend WithEvents HabboList As New Global.Dalleza.Dalleza.Tool.Habbos.HabboCollection
 
     ''' <summary>
+    ''' What the game client says before sckClient has connected; sckClient_Connected sends it on.
+    ''' </summary>
+    Private Waiting As String = ""
+
+    ''' <summary>
     ''' The server's packets the main window reads, each ending with Chr1: the users in the room
     ''' (HabboCollection's form), a user leaving (the room index as text), the room entered
     ''' (model and room ID as text), the user sent out of the room, and chat.
@@ -36,12 +41,16 @@ Partial Public Class frmbrowser
         MessageBoxEx.EnableGlass = False
         SigningIn.Close()
         frmlogin.Hide()
+        ' Shown minimized and off the taskbar (its designer) so mimic.dat's filters apply; btnMimicOption restores it.
+        frmMimicOptions.Show()
     End Sub
 
     Private Sub frmbrowser_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         sckServer.Close()
         sckClient.Close()
-        Application.Exit()
+        ' Application.Exit would be cancelled by frmPackets and frmMimicOptions, which only hide when closed.
+        My.Settings.Save()
+        End
     End Sub
 
     Private Sub mnuScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPackets.Click, mnuRoomRaider.Click, mnuEncodeDecode.Click, mnuChatShortcuts.Click, mnuRareValues.Click, mnuAccountCreator.Click, mnuMimicOptions.Click, mnuWelcome.Click, mnuChatbox.Click, mnuAltKeys.Click, mnuOptions.Click, mnuUpgradeInfo.Click, mnuPaymentMethods.Click
@@ -51,7 +60,7 @@ Partial Public Class frmbrowser
         If sender Is mnuChatShortcuts Then ChatShortcuts.Show()
         If sender Is mnuRareValues Then RareValues.Show()
         If sender Is mnuAccountCreator Then AccountCreator.Show()
-        If sender Is mnuMimicOptions Then frmMimicOptions.Show()
+        If sender Is mnuMimicOptions Then btnMimicOption.PerformClick()
         If sender Is mnuWelcome Then Welcome.Show()
         If sender Is mnuChatbox Then chatbox.Show()
         If sender Is mnuAltKeys Then AltKeys.Show()
@@ -91,11 +100,14 @@ Partial Public Class frmbrowser
     ''' </summary>
     Private Sub sckServer_Connected(ByVal RemoteIP As String) Handles sckServer.Connected
         If frmPackets.chkSCKServer.Checked Then frmPackets.AsyncHighlightServer("sckServer is connected.")
+        Waiting = ""
         sckClient.Connect(txtHost.Text, CInt(txtPort.Text))
     End Sub
 
     Private Sub sckClient_Connected(ByVal RemoteIP As String) Handles sckClient.Connected
         If frmPackets.chkSCKClient.Checked Then frmPackets.AsyncHighlightClient("sckClient is connected.")
+        sckClient.SendData(Waiting)
+        Waiting = ""
     End Sub
 
     Private Sub sckServer_Disconnected(ByVal RemoteIP As String) Handles sckServer.Disconnected
@@ -116,7 +128,7 @@ Partial Public Class frmbrowser
     Private Sub sckServer_DataArrival(ByVal Data As String) Handles sckServer.DataArrival
         Data = ApplyFilters(Data)
         If frmPackets.chkSCKServer.Checked Then frmPackets.AsyncHighlightServer("Client says (" & sckServer.RemoteIP & "): " & Data)
-        If sckClient.IsConnected Then sckClient.SendData(Data)
+        If sckClient.IsConnected AndAlso Waiting = "" Then sckClient.SendData(Data) Else Waiting &= Data
     End Sub
 
     ''' <summary>
@@ -125,10 +137,10 @@ Partial Public Class frmbrowser
     Private Sub sckClient_DataArrival(ByVal Data As String) Handles sckClient.DataArrival
         Data = ApplyFilters(Data)
         If frmPackets.chkSCKClient.Checked Then frmPackets.AsyncHighlightClient("Server says (" & sckClient.RemoteIP & "): " & Data)
+        If sckServer.IsConnected Then sckServer.SendData(Data)
         For Each Packet As String In Data.Split(Chr1)
             If Packet.Length >= 2 Then ReadServerPacket(Packet.Substring(0, 2), Packet.Substring(2))
         Next
-        If sckServer.IsConnected Then sckServer.SendData(Data)
     End Sub
 
     ''' <summary>
