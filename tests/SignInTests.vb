@@ -8,6 +8,7 @@ Public Class SignInTests
         MySettings.Default.AutoLogin = False
         UI.Post(Sub()
                     Forms.frmlogin = Nothing
+                    Forms.frmbrowser = Nothing
                     Forms.frmlogin.Show()
                 End Sub)
         UI.TakeMessage(DialogResult.No)
@@ -33,7 +34,7 @@ Public Class SignInTests
             File.Delete(Loader)
             SignIn("tester@hotel.example", "secret")
             Try
-                UI.WaitFor(Function() Forms.frmbrowser.Visible)
+                UI.WaitFor(Function() Forms.frmbrowser.Visible AndAlso Not (Forms.frmlogin.Visible OrElse Application.OpenForms.OfType(Of Global.Dalleza.SigningIn).Any))
                 UI.Run(Sub()
                            With Forms.frmbrowser
                                Assert.Equal("127.0.0.2", .txtHost.Text)
@@ -41,7 +42,6 @@ Public Class SignInTests
                                Assert.StartsWith("ST-", .txtSSOTicket.Text)
                                Assert.Equal("http://images.habbo.com/client/Habbo.swf", .txtSWF.Text)
                                Assert.Equal(".com", .HotelDomain)
-                               Assert.False(Forms.frmlogin.Visible OrElse Application.OpenForms.OfType(Of Global.Dalleza.SigningIn).Any)
                            End With
                        End Sub)
                 Assert.Contains("connection.info.host=127.0.0.1", File.ReadAllText(Loader))
