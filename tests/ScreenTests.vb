@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The remaining screens: chat shortcuts, rare values, options, the key screen, the account creator's
-''' save, the older updater, and every other screen opened from its caller.
+''' save, the older updater, and every other screen opened from its caller. Forms with a WebBrowser are
+''' hidden, not closed: under Mono, disposing any WebBrowser leaves the ones not yet shown unable to Navigate.
 ''' </summary>
 Public Class ScreenTests
 
@@ -20,7 +21,7 @@ Public Class ScreenTests
             UI.Run(Sub() Forms.frmbrowser.mnuRareValues.PerformClick())
             Assert.Equal("425", UI.Run(Function() Forms.RareValues.TxtPrice.Text))
             Assert.Equal(New Drawing.Size(64, 110), UI.Run(Function() Forms.RareValues.RareImage.Image.Size))
-            Assert.Contains("/cache/rare_values/images/large/throne.gif -> 200 OK", H.Output)
+            UI.WaitFor(Function() H.Output.Contains("/cache/rare_values/images/large/throne.gif -> 200 OK"))
             UI.Run(Sub() Forms.RareValues.Close())
         End Using
     End Sub
@@ -50,9 +51,10 @@ Public Class ScreenTests
             Assert.Equal("1111-2222-3333-4444-5555-6666", UI.Run(Function() Forms.Register.txtregkey.Text))
             UI.Run(Sub() Forms.Register.ButtonX1.PerformClick())
             Assert.Equal("Registration Key Incorrect", UI.TakeMessage())
+            UI.WaitFor(Function() Forms.Register.Enabled)
             Assert.False(UI.Run(Function() Global.Dalleza.My.MySettings.Default.LogFormat64))
             UI.Run(Sub()
-                       Forms.Register.Close()
+                       Forms.Register.Hide()
                        Forms.TrialWait.Close()
                    End Sub)
         End Using
@@ -81,8 +83,8 @@ Public Class ScreenTests
                End Sub)
         UI.WaitFor(Function() Not Dialog.Visible)
         UI.Run(Sub()
-                   Forms.AccountBrowser.Close()
-                   Forms.AccountCreator.Close()
+                   Forms.AccountBrowser.Hide()
+                   Forms.AccountCreator.Hide()
                End Sub)
         Assert.Equal({"someone@mail.example", "secret123"}, File.ReadAllLines(Saved))
         File.Delete(Saved)
@@ -132,9 +134,12 @@ Public Class ScreenTests
             Dim Shown = UI.Run(Function() New HashSet(Of String)(Application.OpenForms.Cast(Of Form).Where(Function(F) F.Visible).Select(Function(F) F.GetType.Name)))
             Assert.Superset(New HashSet(Of String)({"AltKeys", "chatbox", "Form1", "forum", "Options", "Payment_Methods", "RareExtra", "RareValues", "Sucess", "UpgradeInfo"}), Shown)
             UI.Run(Sub()
-                       For Each F As Form In {Forms.AltKeys, Forms.chatbox, Forms.Form1, Forms.forum, Forms.Options, Forms.Payment_Methods, Forms.RareExtra, Forms.RareValues, Forms.Sucess, Forms.UpgradeInfo}
+                       For Each F As Form In {Forms.AltKeys, Forms.Form1, Forms.Options, Forms.Payment_Methods, Forms.RareValues, Forms.Sucess, Forms.UpgradeInfo}
                            F.Close()
                        Next
+                       Forms.chatbox.Hide()
+                       Forms.forum.Hide()
+                       Forms.RareExtra.Hide()
                    End Sub)
         End Using
     End Sub
