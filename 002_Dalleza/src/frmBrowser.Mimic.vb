@@ -16,7 +16,7 @@ Partial Public Class frmbrowser
     Private Sub MimicTool_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If My.Settings.LogFormat64 Then
         Else
-            Me.TitleText = "Mimic Tool (Trial Version)"
+            gbMimic.Text = "Mimic Tool (Trial Version)"
         End If
     End Sub
 
@@ -72,6 +72,8 @@ Partial Public Class frmbrowser
     End Sub
 
     Private Sub cmbHabbos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbHabbos.SelectedIndexChanged
+        ' Mono raises this when the chosen user is removed; HabboList_ItemRemoved handles that case.
+        If cmbHabbos.SelectedItem Is Nothing Then Return
         CurrentHabbo = HabboList.Find(cmbHabbos.GetItemText(cmbHabbos.SelectedItem))
         If btnMimic.Text = "Stop Mimic" Then btnMimic.Text = "Start Mimic"
     End Sub
