@@ -48,11 +48,6 @@ Friend Class GameLink
         Return Got
     End Function
 
-    ''' <summary>Waits until the message box just answered is gone: the code that showed it has gone on.</summary>
-    Friend Shared Sub Answered()
-        UI.WaitFor(Function() Not Application.OpenForms.Cast(Of Form).Any(Function(F) F.GetType.Name = "MessageBoxForm"))
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Client.Close()
         Read(Server, Nothing)

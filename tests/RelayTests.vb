@@ -71,7 +71,6 @@ Public Class RelayTests
                 End Sub)
         Try
             Assert.Equal("Saved successfully!", UI.TakeMessage())
-            GameLink.Answered()
             Dim Loaded = UI.Run(Function()
                                     Dim Again As New frmPackets
                                     Again.Show()
@@ -110,7 +109,6 @@ Public Class RelayTests
                     Forms.frmPackets.btnCleanServer.PerformClick()
                 End Sub)
         Assert.Equal("Do you really want to clean the packet log?", UI.TakeMessage(DialogResult.Yes))
-        GameLink.Answered()
         Assert.DoesNotContain("find me", UI.Run(Function() Forms.frmPackets.rtbSCKServer.Text))
         UI.Run(Sub() Forms.frmPackets.Hide())
     End Sub

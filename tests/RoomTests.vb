@@ -135,7 +135,6 @@ Public Class RoomTests
                         Forms.frmbrowser.btnVisit.PerformClick()
                     End Sub)
             Assert.Equal("You have to write an ID.", UI.TakeMessage())
-            GameLink.Answered()
             UI.Run(Sub()
                        Forms.frmbrowser.txtRoomID.Text = "77"
                        Forms.frmbrowser.btnVisit.PerformClick()

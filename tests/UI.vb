@@ -57,7 +57,7 @@ Friend Module UI
     End Sub
 
     ''' <summary>
-    ''' Waits for a message box (Mono's MessageBoxForm), returns its text and closes it with the given answer.
+    ''' Waits for a message box (Mono's MessageBoxForm), returns its text, closes it and waits for it to go with the given answer.
     ''' </summary>
     Friend Function TakeMessage(Optional ByVal Answer As DialogResult = DialogResult.OK) As String
         Dim Box As Form = Nothing
@@ -65,11 +65,12 @@ Friend Module UI
                     Box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(F) F.GetType.Name = "MessageBoxForm")
                     Return Box IsNot Nothing
                 End Function)
-        Return Run(Function()
+        TakeMessage = Run(Function()
                        Dim Field = Box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                        Dim Text As String = CStr(Field.GetValue(Box))
                        Box.DialogResult = Answer
                        Return Text
                    End Function)
+        WaitFor(Function() Not Box.Visible)
     End Function
 End Module

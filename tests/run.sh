@@ -10,7 +10,8 @@ RUNNER="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 WORK="$(mktemp -d)"
 cd "$WORK"
 set +e
-PATH="$ROOT/stubs/bin:$PATH" xvfb-run -a -s "-screen 0 1280x1024x24" \
+# A run that hangs (a modal box nobody answers) is stopped after 15 minutes.
+PATH="$ROOT/stubs/bin:$PATH" timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" \
   mono "$RUNNER" "$ROOT/tests/bin/Debug/net48/Dalleza.Tests.dll" -noshadow -parallel none -xml "$WORK/results.xml" "$@"
 rc=$?
 set -e
