@@ -118,7 +118,6 @@ Partial Public Class frmbrowser
 
     Private Sub sckClient_Disconnected(ByVal RemoteIP As String) Handles sckClient.Disconnected
         If frmPackets.chkSCKClient.Checked Then frmPackets.AsyncHighlightClient("sckClient is disconnected.")
-        sckServer.Close()
         sckServer.BeginListen(CInt(txtPort.Text))
     End Sub
 
@@ -175,11 +174,11 @@ Partial Public Class frmbrowser
     ''' Repeats what the chosen user says, after the ticked replacements of frmMimicOptions.
     ''' </summary>
     Private Sub Mimic(ByVal Body As String, ByVal Shout As Boolean)
-        If btnMimic.Text <> "Stop Mimic" OrElse CurrentHabbo Is Nothing OrElse Body = "" Then Return
-        Dim Length As Integer = (AscW(Body(0)) >> 3) And 7
-        If Not Global.Dalleza.Dalleza.Tool.Encoding.IsVL64(Body.Substring(0, Math.Min(Length, Body.Length))) Then Return
-        If Global.Dalleza.Dalleza.Tool.Encoding.Decode(Body, Global.Dalleza.Dalleza.Tool.Encoding.EncodingScheme.VL64) <> CurrentHabbo.RoomIDDecoded Then Return
-        Dim Text As String = Body.Substring(Length).Split(Chr2)(0)
+        If btnMimic.Text <> "Stop Mimic" OrElse CurrentHabbo Is Nothing Then Return
+        ' A VL64 value carries its own length, so the body starts with the chosen user's index only if it is theirs.
+        Dim Index As String = Global.Dalleza.Dalleza.Tool.Encoding.Encode(CurrentHabbo.RoomIDDecoded, Global.Dalleza.Dalleza.Tool.Encoding.EncodingScheme.VL64)
+        If Not Body.StartsWith(Index) Then Return
+        Dim Text As String = Body.Substring(Index.Length).Split(Chr2)(0)
         For Each Item As ListViewItem In frmMimicOptions.lstFilters.Items
             If Item.Checked Then Text = Microsoft.VisualBasic.Strings.Replace(Text, Item.SubItems(0).Text, Item.SubItems(1).Text, 1, -1, If(frmMimicOptions.chkCase.Checked, CompareMethod.Binary, CompareMethod.Text))
         Next
