@@ -41,12 +41,13 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
-    Public Sub AWrongKeyIsRefused()
+    Public Sub TheKeyScreenShowsTheIPAddressAndRefusesAWrongKey()
         Using New Hotel()
             UI.Run(Sub() Forms.TrialWait.Show())
             UI.Post(Sub() Forms.TrialWait.btnRegister.PerformClick())
-            Assert.Equal("A Valid IP Address Is Required To Activate!", UI.TakeMessage())
             UI.WaitFor(Function() Forms.Register.Visible)
+            Assert.False(UI.Run(Function() Application.OpenForms.Cast(Of Form).Any(Function(F) F.GetType.Name = "MessageBoxForm")))
+            Assert.Equal("127.0.0.1", UI.Run(Function() Forms.Register.textboxIP.Text))
             UI.Run(Sub() Forms.Register.txtregkey.SelectedText = "1111-2222-3333-4444-5555-6666x")
             Assert.Equal("1111-2222-3333-4444-5555-6666", UI.Run(Function() Forms.Register.txtregkey.Text))
             UI.Run(Sub() Forms.Register.ButtonX1.PerformClick())

@@ -66,7 +66,7 @@ Public Class frmSearch
     End Sub
     ''' <summary>
     ''' Find always searches from the start of the text; for example, with text abcabc and search
-    ''' bc, Find selects and returns 1, so Index becomes 1 + 2 = 3.
+    ''' bc, Find returns 1, the hit is selected and Index becomes 1 + 2 = 3.
     ''' </summary>
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
         If chkCase.Checked = True Then
@@ -87,6 +87,7 @@ Public Class frmSearch
             frmPackets.TopMost = True
             TopMost = True
         Else
+            Rtb.Select(Index, txtToSearch.TextLength)
             'Set focus back to the Rich TextBox so the selection shows.
             Rtb.Focus()
             Index += txtToSearch.TextLength
@@ -114,6 +115,7 @@ Public Class frmSearch
             frmPackets.TopMost = True
             TopMost = True
         Else
+            Rtb.Select(Index, txtToSearch.TextLength)
             'Set focus back to the Rich TextBox so the selection shows.
             Rtb.Focus()
             Index += txtToSearch.TextLength

@@ -2,7 +2,8 @@
 '  - an HTTP server the program reaches as its HTTP proxy (http_proxy=http://127.0.0.1:HttpPort), answering
 '    for every host the program asks: the update channel (version.txt, URL.txt and the installer, served from
 '    WebFolder), the hotel web site's sign-in (POST /account/submit, then GET /client with the session cookie),
-'    the avatar imaging (/habbo-imaging/avatarimage) and the rare-value images (generated pictures);
+'    the avatar imaging (/habbo-imaging/avatarimage), the rare-value images (generated pictures) and the
+'    IP-address lookup (automation.whatismyip.com: the caller's own address, as this server sees it);
 '  - the game server on GameHost:GamePort, speaking the game's framing: server packets are a two-character
 '    B64 header, the body and Chr(1); client packets are a three-character B64 length, the header and the body.
 '    Client "@B" + room ID as text enters a room; chat ("@t"/"@w") starting with ":" runs :enter NAME,
@@ -92,6 +93,9 @@ Module Hotel
             ElseIf (P.StartsWith("/cache/rare_values/") OrElse P.StartsWith("/images/")) AndAlso (P.EndsWith(".gif") OrElse P.EndsWith(".png")) Then
                 Type = "image/" & P.Substring(P.Length - 3)
                 Content = Picture(Path.GetFileNameWithoutExtension(P), 2, If(P.EndsWith(".gif"), Imaging.ImageFormat.Gif, Imaging.ImageFormat.Png))
+            ElseIf Url.Host = "automation.whatismyip.com" Then
+                Type = "text/plain"
+                Content = Latin1.GetBytes(CType(Client.Client.RemoteEndPoint, IPEndPoint).Address.ToString)
             ElseIf Request(0) = "GET" AndAlso IO.File.Exists(File) Then
                 Type = "application/octet-stream"
                 Content = IO.File.ReadAllBytes(File)
