@@ -12,7 +12,7 @@ cd "$WORK"
 set +e
 # A run that hangs (a modal box nobody answers) is stopped after 15 minutes.
 PATH="$ROOT/stubs/bin:$PATH" timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" \
-  mono "$RUNNER" "$ROOT/tests/bin/Debug/net48/Dalleza.Tests.dll" -noshadow -parallel none -xml "$WORK/results.xml" "$@"
+  mono "$RUNNER" "$ROOT/tests/bin/Debug/net48/Dalleza.Tests.exe" -noshadow -parallel none -xml "$WORK/results.xml" "$@"
 rc=$?
 set -e
 passed=$(grep -o 'passed="[0-9]*"' "$WORK/results.xml" 2>/dev/null | head -1 | tr -dc 0-9)

@@ -48,6 +48,10 @@ Partial Public Class frmbrowser
     Private Sub frmbrowser_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         sckServer.Close()
         sckClient.Close()
+        If frmPackets.chkAutoSave.Checked Then
+            frmPackets.rtbSCKClient.SaveFile(AppDomain.CurrentDomain.BaseDirectory & "ServerToClient.txt", RichTextBoxStreamType.PlainText)
+            frmPackets.rtbSCKServer.SaveFile(AppDomain.CurrentDomain.BaseDirectory & "ClientToServer.txt", RichTextBoxStreamType.PlainText)
+        End If
         ' Application.Exit would be cancelled by frmPackets and frmMimicOptions, which only hide when closed.
         My.Settings.Save()
         End
@@ -135,7 +139,12 @@ Partial Public Class frmbrowser
     ''' </summary>
     Private Sub sckClient_DataArrival(ByVal Data As String) Handles sckClient.DataArrival
         Data = ApplyFilters(Data)
-        If frmPackets.chkSCKClient.Checked Then frmPackets.AsyncHighlightClient("Server says (" & sckClient.RemoteIP & "): " & Data)
+        If frmPackets.chkSCKClient.Checked Then
+            ' With "Split Chr1" ticked, each packet (up to and with its Chr1) is a line of its own.
+            For Each Line As String In If(frmPackets.chkSplit.Checked, System.Text.RegularExpressions.Regex.Split(Data, "(?<=\x01)").Where(Function(Packet) Packet <> ""), {Data})
+                frmPackets.AsyncHighlightClient("Server says (" & sckClient.RemoteIP & "): " & Line)
+            Next
+        End If
         If sckServer.IsConnected Then sckServer.SendData(Data)
         For Each Packet As String In Data.Split(Chr1)
             If Packet.Length >= 2 Then ReadServerPacket(Packet.Substring(0, 2), Packet.Substring(2))

@@ -124,7 +124,10 @@ Partial Public Class frmPackets
 
             ' Only lines containing "Server says" get per-character colouring. Lines with
             ' "sckClient is connected." turn fully green, and every other line turns dark red.
-            If .Text.Contains("Server says") = True Then
+            ' With "Syntax Highlighting" unticked the line stays plain text.
+            If Not chkSyntSCKClient.Checked Then
+                If chkCHR.Checked Then .Text = Value.Replace(Chr1, "{1}").Replace(Chr2, "{2}")
+            ElseIf .Text.Contains("Server says") = True Then
 
                 ' select chr(2)
                 If .Text.Contains(Chr2) = True Then
@@ -185,9 +188,10 @@ Partial Public Class frmPackets
 
         With TempRtb
             While Count <> 0 ' this cycle is used if the command "server says" has more than one occurrence of chr(2)
-                ' Find selects the hit it returns, so the later SelectedText and SelectionColor
+                ' The hit Find returns is selected, so the later SelectedText and SelectionColor
                 ' act on that exact match.
                 position = .Find(Highlight, position, RichTextBoxFinds.MatchCase)
+                .Select(position, Highlight.Length)
                 If ChrReplace IsNot Nothing Then
                     .SelectedText = ChrReplace
                     ' The replacement is three characters long, so the selection is widened to
@@ -244,10 +248,13 @@ Partial Public Class frmPackets
         With TempRtb
             .Text = Value.ToString
 
-            If .Text.Contains("Client says") = True Then
-                ' Find with the regex match selects the header text, and the following
-                ' SelectionFont applies bold to that selection only.
-                .Find(System.Text.RegularExpressions.Regex.Match(.Text, "Client says \(\d+\.\d+\.\d+\.\d+\)\:").Value)
+            If Not chkSyntSCKServer.Checked Then
+                ' "Syntax Highlighting" unticked: the line stays plain text.
+            ElseIf .Text.Contains("Client says") = True Then
+                ' The header text that Find returns for the regex match is selected, and the
+                ' following SelectionFont applies bold to that selection only.
+                Dim Header As String = System.Text.RegularExpressions.Regex.Match(.Text, "Client says \(\d+\.\d+\.\d+\.\d+\)\:").Value
+                .Select(.Find(Header), Header.Length)
 
                 .SelectionFont = New Font(rtbSCKServer.Font.FontFamily, rtbSCKServer.Font.Size, FontStyle.Bold)
             ElseIf .Text.Contains("sckServer is connected.") = True Then
