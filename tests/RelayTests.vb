@@ -92,7 +92,7 @@ Public Class RelayTests
             Using Child As Process = Process.Start(New ProcessStartInfo("mono", """" & Reflection.Assembly.GetExecutingAssembly.Location & """") With {.UseShellExecute = False})
                 Assert.True(Child.WaitForExit(60000))
             End Using
-            Assert.Contains("Server says (127.0.0.2): @Bwelcome", File.ReadAllText(Logs(0)))
+            Assert.Contains("Server says (127.0.0.2): " & Program.Welcome, File.ReadAllText(Logs(0)))
             Assert.Contains("Client says (127.0.0.1): @Ahello", File.ReadAllText(Logs(1)))
         Finally
             Array.ForEach(Logs, AddressOf File.Delete)

@@ -49,8 +49,8 @@ Partial Public Class frmbrowser
         sckServer.Close()
         sckClient.Close()
         If frmPackets.chkAutoSave.Checked Then
-            frmPackets.rtbSCKClient.SaveFile(AppDomain.CurrentDomain.BaseDirectory & "ServerToClient.txt", RichTextBoxStreamType.PlainText)
-            frmPackets.rtbSCKServer.SaveFile(AppDomain.CurrentDomain.BaseDirectory & "ClientToServer.txt", RichTextBoxStreamType.PlainText)
+            IO.File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory & "ServerToClient.txt", frmPackets.rtbSCKClient.Text)
+            IO.File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory & "ClientToServer.txt", frmPackets.rtbSCKServer.Text)
         End If
         ' Application.Exit would be cancelled by frmPackets and frmMimicOptions, which only hide when closed.
         My.Settings.Save()
