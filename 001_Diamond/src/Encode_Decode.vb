@@ -38,7 +38,7 @@ Public Class Encode_Decode
             Me.txtOut.Clear()
 
             For Each i As Integer In ints
-                Me.txtOut.AppendText(DiamondTool.Encoding.Encode(i.ToString, DiamondTool.Encoding.EncodingScheme.VL64) & " = " & i.ToString & Environment.NewLine)
+                Me.txtOut.AppendText(DiamondTool.Encoding.Encode(i.ToString, If(rbVL64.Checked, DiamondTool.Encoding.EncodingScheme.VL64, DiamondTool.Encoding.EncodingScheme.B64)) & " = " & i.ToString & Environment.NewLine)
             Next
 
         Catch ex As Exception

@@ -40,7 +40,8 @@ Public Class Update
         End If
     End Sub
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
-        Dim latestversion = My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt")
+        ' A failed download counts as a blank file: the server could not be reached.
+        Dim latestversion = If(e.Error Is Nothing, My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt"), "")
         If Not latestversion = Application.ProductVersion Then
             If latestversion = "" Then
                 Label1.Text = "Cannot Connect To Update Server " & vbNewLine & " - Please Try Again Later"
@@ -61,29 +62,18 @@ Public Class Update
             End If
         Else
             Dim File = "C:\Program Files\Dalleza\Version.txt"
-            If System.IO.File.Exists("C:\Program Files\Dalleza\Version.txt") = True Then
-                System.IO.File.Delete("C:\Program Files\Dalleza\Version.txt")
-                File = "C:\Program Files\Dalleza\Update.exe"
-                If System.IO.File.Exists("C:\Program Files\Dalleza\Update.exe") = True Then
-                    System.IO.File.Delete("C:\Program Files\Dalleza\Update.exe")
-                    File = "C:\Program Files\Dalleza\Update.vbs"
-                    If System.IO.File.Exists("C:\Program Files\Dalleza\Update.vbs") = True Then
-                        System.IO.File.Delete("C:\Program Files\Dalleza\Update.vbs")
-                        File = "C:\Program Files\Dalleza\READ ME.txt"
-                        If System.IO.File.Exists("C:\Program Files\Dalleza\READ ME.txt") = True Then
-                            System.IO.File.Delete("C:\Program Files\Dalleza\READ ME.txt")
-                            File = "C:\Program Files\Dalleza\dalleza.png"
-                            If System.IO.File.Exists("C:\Program Files\Dalleza\dalleza.png") = True Then
-                                System.IO.File.Delete("C:\Program Files\Dalleza\dalleza.png")
-                                File = "C:\Program Files\Dalleza\Update.zip"
-                                If System.IO.File.Exists("C:\Program Files\Dalleza\Update.zip") = True Then
-                                    System.IO.File.Delete("C:\Program Files\Dalleza\Update.zip")
-                                End If
-                            End If
-                        End If
-                    End If
-                End If
-            End If
+            ' Each leftover is deleted on its own, whether or not the ones before it were there.
+            If System.IO.File.Exists("C:\Program Files\Dalleza\Version.txt") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\Version.txt")
+            File = "C:\Program Files\Dalleza\Update.exe"
+            If System.IO.File.Exists("C:\Program Files\Dalleza\Update.exe") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\Update.exe")
+            File = "C:\Program Files\Dalleza\Update.vbs"
+            If System.IO.File.Exists("C:\Program Files\Dalleza\Update.vbs") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\Update.vbs")
+            File = "C:\Program Files\Dalleza\READ ME.txt"
+            If System.IO.File.Exists("C:\Program Files\Dalleza\READ ME.txt") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\READ ME.txt")
+            File = "C:\Program Files\Dalleza\dalleza.png"
+            If System.IO.File.Exists("C:\Program Files\Dalleza\dalleza.png") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\dalleza.png")
+            File = "C:\Program Files\Dalleza\Update.zip"
+            If System.IO.File.Exists("C:\Program Files\Dalleza\Update.zip") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\Update.zip")
             Label1.Text = "You Have The Latest Version"
             If CBool(My.Settings.Entered) Then
                 Me.Hide()
@@ -97,6 +87,12 @@ Public Class Update
         End If
     End Sub
     Private Sub WebClient2_DownloadFileCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient2.DownloadFileCompleted
+        ' A failed download leaves no whole installer to run.
+        If e.Error IsNot Nothing Then
+            TitleText = "Update - Failed!"
+            MessageBoxEx.Show(e.Error.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
         Dim UpdateReader1 = My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Update.exe")
         Label2.Text = "Update Downloaded."
         Label2.ForeColor = Color.Red

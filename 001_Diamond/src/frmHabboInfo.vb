@@ -28,10 +28,15 @@ Public Class frmHabboInfo
             For i = 0 To 7
                 ' Body and head share the same direction, so image i faces one way as a whole.
                 Dim req As WebRequest = WebRequest.Create("http://habbo" & HotelDomain.ToString & "/habbo-imaging/avatarimage?user=" & txtUsername.Text & "&direction=" & i & "&head_direction=" & i & "&size=l")
-                Images.Add(Image.FromStream(req.GetResponse.GetResponseStream))
+                ' Each response is closed, or the connections run out after the first two images.
+                Using Response As WebResponse = req.GetResponse
+                    Images.Add(Image.FromStream(Response.GetResponseStream))
+                End Using
             Next
             ' Index 4 is shown first, and ThreadSafePicture sets Direction to 4 to match it.
             pbAvatar.Invoke(New ThreadSafePic(AddressOf ThreadSafePicture), Images(4), False)
+        Catch ex As ThreadAbortException
+            ' Abort closes the dialog, so nothing is shown on it.
         Catch ex As Exception
             Try
                 ' Any failed download ends the whole load, and the error image is shown instead;
