@@ -18,6 +18,9 @@ Public Class EncodingTests
                                  Forms.EncodeDecodeForm.txtIn.Text = "200"
                                  Forms.EncodeDecodeForm.btnEncode.PerformClick()
                                  Results.Add(Forms.EncodeDecodeForm.txtOut.Text)
+                                 Forms.EncodeDecodeForm.txtIn.Text = "CH@A"
+                                 Forms.EncodeDecodeForm.btnDecode.PerformClick()
+                                 Results.Add(Forms.EncodeDecodeForm.txtOut.Text)
                                  Forms.EncodeDecodeForm.rbVL64.Checked = True
                                  Forms.EncodeDecodeForm.txtIn.Text = "IUAXzC"
                                  Forms.EncodeDecodeForm.btnDecode.PerformClick()
@@ -25,7 +28,7 @@ Public Class EncodingTests
                                  Return Results
                              End Function)
         Dim NL As String = Environment.NewLine
-        Assert.Equal({"I", "UA", "XzC", "CH", "I = 1" & NL & "UA = -5" & NL & "XzC = 1000" & NL}, Encoded)
+        Assert.Equal({"I", "UA", "XzC", "CH", "CH = 200" & NL & "@A = 1" & NL, "I = 1" & NL & "UA = -5" & NL & "XzC = 1000" & NL}, Encoded)
 
         UI.Post(Sub()
                     Forms.EncodeDecodeForm.txtIn.Text = "XzC" & "X"
@@ -76,5 +79,17 @@ Public Class EncodingTests
         Dim Second = HabboCollection.GetHabboFromPacket(First.PacketRest)
         Assert.Equal(("Bob", 77, 4, Habbo.Gender.Male), (Second.Habbo.Username, Second.Habbo.ID, Second.Habbo.RoomIDDecoded, Second.Habbo.Sex))
         Assert.Equal("", Second.PacketRest)
+    End Sub
+
+    <Fact>
+    Public Sub HabboCollectionIsSearchedWhileItsQueueAddsUsers()
+        Dim C2 As Char = Convert.ToChar(2)
+        Dim Vl = Function(V As Integer) Encoding.Encode(V, Encoding.EncodingScheme.VL64)
+        Dim Users As New HabboCollection()
+        Users.BeginAdd(String.Concat(Enumerable.Range(1, 3000).Select(Function(I) Vl(0) & Vl(I) & "U" & I & C2 & C2 & "hd" & C2 & Vl(I) & Vl(1) & Vl(2) & "0.0" & C2 & "m" & C2 & "ch=s01" & C2)))
+        Dim Until_ As Date = Date.Now.AddSeconds(60)
+        Do Until Users.Find("U3000") IsNot Nothing
+            Assert.True(Date.Now < Until_)
+        Loop
     End Sub
 End Class

@@ -154,6 +154,13 @@ Public Class RelayTests
                                     Return {Item.Text, Item.SubItems(1).Text}
                                 End Function)
             Assert.Equal({"@Aold", "@Anew" & Chr(1)}, Loaded)
+            ' A filter unticked since the save is an unsaved change; No rolls it back.
+            UI.Post(Sub()
+                        Forms.frmPackets.lstFilters.Items(0).Checked = False
+                        Forms.frmPackets.Close()
+                    End Sub)
+            Assert.Equal("There are unsaved changes, would you like to save them?", UI.TakeMessage(DialogResult.No))
+            Assert.True(UI.Run(Function() Forms.frmPackets.lstFilters.Items(0).Checked))
         Finally
             File.Delete(AppDomain.CurrentDomain.BaseDirectory & "filters.dat")
             UI.Run(Sub()

@@ -150,6 +150,13 @@ Public Class RoomTests
             Assert.Equal("D^H" & Vl(5) & C1 & "D^H" & Vl(6) & C1 & "D^H" & Vl(7) & C1, GameLink.Read(Link.Client, Vl(7) & C1))
             UI.WaitFor(Function() Forms.RoomRaider.BtnRaidStart.Visible)
             Assert.Equal("8", UI.Run(Function() Forms.frmbrowser.txtRoomID.Text))
+            UI.Run(Sub()
+                       Forms.RoomRaider.txtstart.Text = ""
+                       Forms.RoomRaider.txtend.Text = "10"
+                       Forms.RoomRaider.BtnRaidStart.PerformClick()
+                   End Sub)
+            Assert.Equal("D^H" & Vl(8) & C1 & "D^H" & Vl(9) & C1, GameLink.Read(Link.Client, Vl(9) & C1))
+            UI.WaitFor(Function() Forms.RoomRaider.BtnRaidStart.Visible)
             UI.Run(Sub() Forms.RoomRaider.Close())
         End Using
     End Sub

@@ -22,19 +22,25 @@ Public Class ScreenTests
             Assert.Equal("425", UI.Run(Function() Forms.RareValues.TxtPrice.Text))
             Assert.Equal(New Drawing.Size(64, 110), UI.Run(Function() Forms.RareValues.RareImage.Image.Size))
             UI.WaitFor(Function() H.Output.Contains("/cache/rare_values/images/large/throne.gif -> 200 OK"))
+            UI.Run(Sub() Forms.RareValues.ComboBoxEx1.Text = "Violet Smoke Machine")
+            Assert.Equal("532", UI.Run(Function() Forms.RareValues.TxtPrice.Text))
+            UI.WaitFor(Function() H.Output.Contains("/cache/rare_values/images/large/violet_smoke_machine.gif -> 200 OK"))
             UI.Run(Sub() Forms.RareValues.Close())
         End Using
     End Sub
 
     <Fact>
-    Public Sub OptionsAutoSignInSurvivesASettingsReload()
+    Public Sub OptionsAutoSignInSurvivesASettingsReloadAndLowPriorityIsIdle()
         UI.Run(Sub()
                    Global.Dalleza.My.MySettings.Default.AutoLogin = False
                    Forms.Options.Show()
                    Forms.Options.CheckBoxX1.Checked = True
+                   Forms.Options.ComboBox1.Text = "Low"
                End Sub)
         Assert.True(New Global.Dalleza.My.MySettings().AutoLogin)
+        Assert.Equal(ProcessPriorityClass.Idle, Process.GetCurrentProcess.PriorityClass)
         UI.Run(Sub()
+                   Forms.Options.ComboBox1.Text = "Normal"
                    Forms.Options.CheckBoxX1.Checked = False
                    Forms.Options.Close()
                End Sub)
@@ -62,33 +68,46 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
-    Public Sub AccountBrowserSavesTheMailAndPassword()
+    Public Sub AccountCreatorPastesNoClipboardAndAccountBrowserSavesTheMailAndPasswordOrSaysWhyNot()
         Dim Saved As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N") & ".txt")
+        ' The mail grabber's click fails (no page here): whatever the clipboard holds is no mail.
         UI.Run(Sub()
+                   Clipboard.SetText("clipboard text")
                    Forms.frmbrowser.mnuAccountCreator.PerformClick()
+                   Forms.AccountCreator.MailGrabber.Interval = 50
+                   Forms.AccountCreator.MailGrabber.Start()
+               End Sub)
+        Threading.Thread.Sleep(500)
+        Assert.Equal("", UI.Run(Function() Forms.AccountCreator.TxtEmail.Text))
+        UI.Run(Sub()
                    Forms.AccountCreator.TxtEmail.Text = "someone@mail.example"
                    Forms.AccountCreator.TxtPassword.Text = "secret123"
                End Sub)
         UI.WaitFor(Function() Forms.AccountCreator.BtnCreate.Enabled)
         UI.Run(Sub() Forms.AccountBrowser.Show())
-        UI.Post(Sub() Forms.AccountBrowser.ButtonX3.PerformClick())
-        Dim Dialog As Form = Nothing
-        UI.WaitFor(Function()
-                       Dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(F) F.Text = "Save As")
-                       Return Dialog IsNot Nothing
-                   End Function)
-        UI.Run(Sub()
-                   Dim Controls = Dialog.Controls.Cast(Of Control)()
-                   Controls.OfType(Of ComboBox).First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Saved
-                   Controls.OfType(Of Button).First(Function(B) B.Text = "Save").PerformClick()
-               End Sub)
-        UI.WaitFor(Function() Not Dialog.Visible)
+        Dim SaveAs = Sub(FileName As String)
+                         UI.Post(Sub() Forms.AccountBrowser.ButtonX3.PerformClick())
+                         Dim Dialog As Form = Nothing
+                         UI.WaitFor(Function()
+                                        Dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(F) F.Text = "Save As")
+                                        Return Dialog IsNot Nothing
+                                    End Function)
+                         UI.Run(Sub()
+                                    Dim Controls = Dialog.Controls.Cast(Of Control)()
+                                    Controls.OfType(Of ComboBox).First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                                    Controls.OfType(Of Button).First(Function(B) B.Text = "Save").PerformClick()
+                                End Sub)
+                         UI.WaitFor(Function() Not Dialog.Visible)
+                     End Sub
+        SaveAs(Saved)
+        Assert.Equal({"someone@mail.example", "secret123"}, File.ReadAllLines(Saved))
+        File.Delete(Saved)
+        SaveAs("/proc/account.txt")
+        Assert.NotEmpty(UI.TakeMessage())
         UI.Run(Sub()
                    Forms.AccountBrowser.Hide()
                    Forms.AccountCreator.Hide()
                End Sub)
-        Assert.Equal({"someone@mail.example", "secret123"}, File.ReadAllLines(Saved))
-        File.Delete(Saved)
     End Sub
 
     <Fact>
@@ -110,6 +129,17 @@ Public Class ScreenTests
             UI.Run(Sub() Forms.Update.Show())
             UI.WaitFor(Function() Forms.Update.TitleText = "Update - Failed!")
             Assert.StartsWith("Cannot Connect To Update Server", UI.Run(Function() Forms.Update.Label1.Text))
+            UI.Run(Sub() Forms.Update.Close())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdateReportsAFailedInstallerDownload()
+        Using H As New Hotel("9.9.9.9")
+            File.Delete(Path.Combine(H.Folder, "Dalleza Installer.exe"))
+            UI.Run(Sub() Forms.Update.Show())
+            Assert.Contains("404", UI.TakeMessage())
+            Assert.NotEqual("Update Downloaded.", UI.Run(Function() Forms.Update.Label2.Text))
             UI.Run(Sub() Forms.Update.Close())
         End Using
     End Sub

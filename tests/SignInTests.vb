@@ -48,6 +48,14 @@ Public Class SignInTests
                 Assert.Throws(Of Net.Sockets.SocketException)(Sub() Call New Net.Sockets.TcpListener(Net.IPAddress.Loopback, H.GamePort).Start())
                 MySettings.Default.Reload()
                 Assert.Equal("tester@hotel.example", MySettings.Default.Mail)
+                Assert.Equal(".com", MySettings.Default.DomainCheck)
+                Assert.DoesNotContain("secret", MySettings.Default.Password)
+                UI.Post(Sub()
+                            Forms.frmlogin = Nothing
+                            Forms.frmlogin.Show()
+                        End Sub)
+                UI.TakeMessage(DialogResult.No)
+                Assert.Equal("secret", UI.Run(Function() Forms.frmlogin.txtPassword.Text))
             Finally
                 UI.Run(Sub()
                            Forms.frmbrowser.sckServer.Close()
@@ -59,10 +67,19 @@ Public Class SignInTests
     End Sub
 
     <Fact>
-    Public Sub WrongPasswordShowsTheSitesMessage()
+    Public Sub WrongPasswordShowsTheSitesMessageAndAnUntickedRememberStoresNothing()
         Using H As New Hotel
-            SignIn("tester@hotel.example", "wrong")
-            Assert.Equal("Your e-mail address and password do not match.", Refusal())
+            MySettings.Default.Remember = False
+            MySettings.Default.Mail = ""
+            Try
+                SignIn("tester@hotel.example", "wrong")
+                Assert.Equal("Your e-mail address and password do not match.", Refusal())
+                MySettings.Default.Reload()
+                Assert.Equal("", MySettings.Default.Mail)
+            Finally
+                MySettings.Default.Remember = True
+                MySettings.Default.Save()
+            End Try
         End Using
     End Sub
 

@@ -1,4 +1,5 @@
 Imports System.Net
+Imports System.Net.Sockets
 
 ''' <summary>
 ''' The start: RegisterationChecker's gate, then Updater's two branches against the hotel stand-in.
@@ -47,5 +48,50 @@ Public Class StartTests
                 Assert.Equal(File.ReadAllText(Path.Combine(H.Folder, "Dalleza Installer.exe")), File.ReadAllText(Installer))
             End Using
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheUpdaterWaitsForTheInstallersAddressAndReportsAFailedDownload()
+        PrepareFolder(Directory.GetCurrentDirectory)
+        Dim Channel As New TcpListener(IPAddress.Loopback, 0)
+        Channel.Start()
+        Call New Threading.Thread(Sub() ServeALateAddress(Channel)) With {.IsBackground = True}.Start()
+        WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", CType(Channel.LocalEndpoint, IPEndPoint).Port)
+        Try
+            UI.Run(Sub()
+                       Forms.Updater = Nothing
+                       Forms.Updater.Show()
+                   End Sub)
+            Assert.Contains("404", UI.TakeMessage())
+            Assert.NotEqual("Update Downloaded.", UI.Run(Function() Forms.Updater.Label2.Text))
+        Finally
+            WebRequest.DefaultWebProxy = Nothing
+            Channel.Stop()
+            UI.Run(Sub() Forms.Updater = Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The update channel, reached as the proxy: a newer version at once, the installer's address a second
+    ''' later, and no installer.
+    ''' </summary>
+    Private Shared Sub ServeALateAddress(ByVal Channel As TcpListener)
+        Try
+            Do
+                Dim Client As TcpClient = Channel.AcceptTcpClient()
+                Call New Threading.Thread(Sub()
+                                              Using Client
+                                                  Dim S As NetworkStream = Client.GetStream, R As New StreamReader(S)
+                                                  Dim Asked As String = R.ReadLine
+                                                  While R.ReadLine <> "" : End While
+                                                  If Asked.Contains("/URL.txt") Then Threading.Thread.Sleep(1000)
+                                                  Dim Body As String = If(Asked.Contains("/version.txt"), "9.9.9.9", "http://files.example/none.exe")
+                                                  Dim Answer = Text.Encoding.ASCII.GetBytes(If(Asked.Contains("none.exe"), "HTTP/1.0 404 Not Found" & vbCrLf & vbCrLf, "HTTP/1.0 200 OK" & vbCrLf & "Content-Length: " & Body.Length & vbCrLf & vbCrLf & Body))
+                                                  S.Write(Answer, 0, Answer.Length)
+                                              End Using
+                                          End Sub) With {.IsBackground = True}.Start()
+            Loop
+        Catch ex As SocketException
+        End Try
     End Sub
 End Class

@@ -12,8 +12,8 @@ Public Class AccountBrowser
     ''' <summary>
     ''' Each check compares the whole URL string exactly, so a page that differs only in scheme or
     ''' query string matches no branch. More than one block can run for the same page. Any
-    ''' exception, such as a missing element, is swallowed by the empty Catch, so the handler stops
-    ''' quietly.
+    ''' exception, such as a missing element, is shown, and control goes back to AccountCreator as
+    ''' on a rejection page.
     ''' </summary>
     Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         Try
@@ -122,6 +122,11 @@ Public Class AccountBrowser
                 Me.TopMost = True
             End If
         Catch ex As Exception
+            Me.TopMost = False
+            MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.TopMost = True
+            AccountCreator.BtnCreate.Enabled = True
+            AccountCreator.Request.Start()
         End Try
     End Sub
 
@@ -168,7 +173,9 @@ Public Class AccountBrowser
             Me.WebBrowser1.Document.GetElementById("recaptcha_response_field").SetAttribute("value", TxtCapacha.Text)
             Me.WebBrowser1.Document.GetElementById("proceed-button").InvokeMember("click")
         Catch ex As Exception
-
+            Me.TopMost = False
+            MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.TopMost = True
         End Try
     End Sub
 
@@ -194,20 +201,24 @@ Public Class AccountBrowser
 
     ''' <summary>
     ''' Writes the e-mail and password as two lines of a text file, opened in output mode, so an
-    ''' existing file is overwritten.
+    ''' existing file is overwritten. A cancelled dialog writes nothing; a failed write is shown.
     ''' </summary>
     Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
         Try
             SaveFileDialog1.Filter = "Text file (*.txt)|*.txt|All files (*.*)|*.*"
             SaveFileDialog1.InitialDirectory = "C:\Program Files\Dalleza"
-            SaveFileDialog1.ShowDialog()
-            ' The fixed file number 1 must be closed by FileClose before it can be opened again.
-            ' If an error occurs between open and close, the empty Catch skips FileClose.
+            If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Return
+            ' The fixed file number 1 must be closed by FileClose before it can be opened again,
+            ' so it is closed in Finally, after an error too.
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
             PrintLine(1, txtmail.Text)
             PrintLine(1, TxtPassword.Text)
-            FileClose(1)
         Catch ex As Exception
+            Me.TopMost = False
+            MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.TopMost = True
+        Finally
+            FileClose(1)
         End Try
     End Sub
 End Class

@@ -499,7 +499,7 @@ Partial Class AccountCreator
         Me.WbPassword.ScriptErrorsSuppressed = True
         Me.WbPassword.Size = New System.Drawing.Size(139, 142)
         Me.WbPassword.TabIndex = 16
-        Me.WbPassword.Url = New System.Uri("http://strongpasswordgenerator.com/", System.UriKind.Absolute)
+        Me.WbPassword.Url = New System.Uri("https://strongpasswordgenerator.com/", System.UriKind.Absolute)
         Me.WbPassword.Visible = False
         Me.WbPassword.WebBrowserShortcutsEnabled = False
         '

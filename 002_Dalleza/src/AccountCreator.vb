@@ -46,7 +46,7 @@ Public Class AccountCreator
                 AccountBrowser.WebBrowser1.Document.GetElementById("bean_day").SetAttribute("value", CmbDay.SelectedItem.ToString)
                 AccountBrowser.WebBrowser1.Document.GetElementById("bean_year").SetAttribute("value", CmbYear.SelectedItem.ToString)
                 AccountBrowser.WebBrowser1.Document.GetElementById("proceed").InvokeMember("click")
-            Else
+            ElseIf System.Diagnostics.Debugger.IsAttached Then
                 System.Diagnostics.Debugger.Break()
             End If
         Catch ex As Exception
@@ -118,7 +118,6 @@ Public Class AccountCreator
                 TxtEmail.Paste() 'Paste New Email
             End If
         Catch ex As Exception
-            TxtEmail.Paste() 'Paste New Email
         End Try
     End Sub
 

@@ -31,10 +31,10 @@ Public Class EncodeDecodeForm
                 decoded = Global.Dalleza.Dalleza.Tool.Encoding.SuperDecode(txtIn.Text, Global.Dalleza.Dalleza.Tool.Encoding.EncodingScheme.B64)
             End If
             txtOut.Clear()
-            ' Every value is shown beside its VL64 form, even under B64, so a decoded 5 prints as
-            ' its VL64 text followed by " = 5".
+            ' Every value is shown beside its form in the chosen scheme, so a decoded 5 prints as
+            ' its encoded text followed by " = 5".
             For Each i As Int32 In decoded
-                txtOut.AppendText(Global.Dalleza.Dalleza.Tool.Encoding.Encode(i.ToString, Global.Dalleza.Dalleza.Tool.Encoding.EncodingScheme.VL64) & " = " & i.ToString & Environment.NewLine)
+                txtOut.AppendText(Global.Dalleza.Dalleza.Tool.Encoding.Encode(i.ToString, If(rbVL64.Checked, Global.Dalleza.Dalleza.Tool.Encoding.EncodingScheme.VL64, Global.Dalleza.Dalleza.Tool.Encoding.EncodingScheme.B64)) & " = " & i.ToString & Environment.NewLine)
             Next
         Catch ex As Exception
             TopMost = False

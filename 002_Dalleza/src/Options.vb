@@ -38,6 +38,7 @@ Public Class Options
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
 
         If ComboBox1.Text = "Low" Then
+            System.Diagnostics.Process.GetCurrentProcess.PriorityClass = ProcessPriorityClass.Idle
         End If
 
         If ComboBox1.Text = "Below Normal" Then

@@ -61,6 +61,7 @@ Public Class RareValues
         ' or a missing selection all end in the one Catch, and the remaining blocks are
         ' skipped.
         Try
+            Dim OldImage As Image = RareImage.Image
             ' The comparison uses the selected ComboItem's string form, which has to equal the
             ' Text set in the designer. For example, the Throne item's Text is "Throne", so
             ' this block is the one that runs for it.
@@ -468,7 +469,7 @@ Public Class RareValues
 
             If ComboBoxEx1.SelectedItem.ToString = "Violet Smoke Machine" Then
                 Dim getHTMLimg As WebClient = New WebClient
-                Dim ImageData() As Byte = getHTMLimg.DownloadData("http://habbox.com/cache/rare_values/images/large/pink_smoke_machine.gif")
+                Dim ImageData() As Byte = getHTMLimg.DownloadData("http://habbox.com/cache/rare_values/images/large/violet_smoke_machine.gif")
                 Dim ms As MemoryStream = New MemoryStream(ImageData)
                 Dim myImage As Bitmap = New Bitmap(ms)
                 RareImage.Image = myImage
@@ -537,6 +538,8 @@ Public Class RareValues
                 TxtPrice.Text = "70"
                 TxtMotto.Text = "Actually, the tree is green... "
             End If
+            ' The previous item's picture, now replaced, is released.
+            If OldImage IsNot Nothing AndAlso OldImage IsNot RareImage.Image Then OldImage.Dispose()
 
         Catch ex As Exception
             ' The error box shows only ex.Message. This can be a network error from

@@ -5,8 +5,8 @@ Imports Dalleza.Dalleza.Tool.Habbos
 ''' <summary>
 ''' Steps the browser form's room-ID box through a range of numbers. Start copies the start number
 ''' into frmbrowser.txtRoomID, locks that box and the speed list, and starts the Raider timer. Each
-''' tick clicks the browser's visit button, then adds one to the ID. When the ID text equals the end
-''' text, the tick stops the timer and unlocks the controls. Stop writes the current ID back into
+''' tick clicks the browser's visit button, then adds one to the ID. When the ID reaches the end
+''' number, the tick stops the timer and unlocks the controls. Stop writes the current ID back into
 ''' the start box, and the speed list sets the timer interval.
 ''' </summary>
 Public Class RoomRaider
@@ -84,8 +84,9 @@ Public Class RoomRaider
         ' then becomes 7, and the timer stops.
         My.Forms.frmbrowser.btnVisit.PerformClick()
         My.Forms.frmbrowser.txtRoomID.Text = CStr(CDbl(My.Forms.frmbrowser.txtRoomID.Text) + 1)
-        ' The check compares text, not numbers, and runs right after the increment.
-        If My.Forms.frmbrowser.txtRoomID.Text = txtend.Text Then
+        ' The check compares numbers and runs right after the increment, so a start past the end
+        ' or an end typed with leading zeros stops too. An empty end box never stops the run.
+        If txtend.Text <> "" AndAlso CDbl(My.Forms.frmbrowser.txtRoomID.Text) >= CDbl(txtend.Text) Then
             Raider.Stop()
             BtnRaidStop.Visible = False
             My.Forms.frmbrowser.txtRoomID.ReadOnly = False
@@ -99,14 +100,13 @@ Public Class RoomRaider
 
 
     Private Sub RaidStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRaidStart.Click
-        ' With an empty end box the start number is not copied. The run then continues from the ID
-        ' the browser already holds, and only Stop can end it, since the ID never equals an empty
-        ' string.
+        ' With an empty end box, or an empty start box, the start number is not copied. The run then
+        ' continues from the ID the browser already holds; with an empty end box only Stop can end it.
         If txtend.Text = "" Then
         Else
             txtstart.Enabled = False
             txtend.Enabled = False
-            My.Forms.frmbrowser.txtRoomID.Text = txtstart.Text
+            If txtstart.Text <> "" Then My.Forms.frmbrowser.txtRoomID.Text = txtstart.Text
         End If
         txtend.Enabled = False
         txtend.Enabled = False

@@ -48,7 +48,8 @@ Public Class Update
     End Sub
 
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
-        Dim str As String = My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt")
+        ' A failed download counts as a blank file: the server could not be reached.
+        Dim str As String = If(e.Error Is Nothing, My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt"), "")
 
         If Not str = Application.ProductVersion Then 'if the downloaded version differs from this one then...
             If (str = "") Then 'if the file is blank the server could not be reached
@@ -69,29 +70,18 @@ Public Class Update
             End If
         Else
             Dim File As String = "C:\Program Files\Dalleza\Version.txt"
-            If IO.File.Exists(File) Then
-                IO.File.Delete(File)
-                File = "C:\Program Files\Dalleza\Update.exe"
-                If IO.File.Exists(File) Then
-                    IO.File.Delete(File)
-                    File = "C:\Program Files\Dalleza\Update.vbs"
-                    If IO.File.Exists(File) Then
-                        IO.File.Delete(File)
-                        File = "C:\Program Files\Dalleza\READ ME.txt"
-                        If IO.File.Exists(File) Then
-                            IO.File.Delete(File)
-                            File = "C:\Program Files\Dalleza\dalleza.png"
-                            If IO.File.Exists(File) Then
-                                IO.File.Delete(File)
-                                File = "C:\Program Files\Dalleza\Update.zip"
-                                If IO.File.Exists(File) Then
-                                    IO.File.Delete(File)
-                                End If
-                            End If
-                        End If
-                    End If
-                End If
-            End If
+            ' Each leftover is deleted on its own, whether or not the ones before it were there.
+            If IO.File.Exists(File) Then IO.File.Delete(File)
+            File = "C:\Program Files\Dalleza\Update.exe"
+            If IO.File.Exists(File) Then IO.File.Delete(File)
+            File = "C:\Program Files\Dalleza\Update.vbs"
+            If IO.File.Exists(File) Then IO.File.Delete(File)
+            File = "C:\Program Files\Dalleza\READ ME.txt"
+            If IO.File.Exists(File) Then IO.File.Delete(File)
+            File = "C:\Program Files\Dalleza\dalleza.png"
+            If IO.File.Exists(File) Then IO.File.Delete(File)
+            File = "C:\Program Files\Dalleza\Update.zip"
+            If IO.File.Exists(File) Then IO.File.Delete(File)
             Label1.Text = "You Have The Latest Version"
             If CBool(My.Settings.Registered) Then
                 Hide()
@@ -106,6 +96,12 @@ Public Class Update
     End Sub
 
     Private Sub WebClient2_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient2.DownloadFileCompleted
+        ' A failed download leaves no whole installer to run.
+        If e.Error IsNot Nothing Then
+            TitleText = "Update - Failed!"
+            MessageBoxEx.Show(e.Error.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
 
         Dim str As String = My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Update.exe")
         UpdateProgress.Value = 100

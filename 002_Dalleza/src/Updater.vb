@@ -64,7 +64,8 @@ Public Class Updater
     End Sub
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
 
-        Dim f2 As String = My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt")
+        ' A failed download counts as a blank file: the server could not be reached.
+        Dim f2 As String = If(e.Error Is Nothing, My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt"), "")
         If f2 <> Application.ProductVersion Then
             If f2 = "" Then
                 Label1.Text = "Cannot Connect To Update Server " & vbCrLf & " - Please Try Again Later"
@@ -77,6 +78,10 @@ Public Class Updater
                 frmlogin.TopMost = False
                 MessageBoxEx.Show("Check Your Internet Connection And Firewall", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
+                ' URL.txt downloads alongside Version.txt: it is read once its download has ended.
+                While WebClient3.IsBusy
+                    Application.DoEvents()
+                End While
                 Dim file As System.IO.StreamReader
                 file = New System.IO.StreamReader("C:\Program Files\Dalleza\URL.txt")
                 TxtDL.Text = file.ReadLine
@@ -113,6 +118,12 @@ Public Class Updater
     End Sub
 
     Private Sub WebClient2_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient2.DownloadFileCompleted
+        ' A failed download leaves no whole installer to run.
+        If e.Error IsNot Nothing Then
+            Me.TitleText = "Update - Failed!"
+            MessageBoxEx.Show(e.Error.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
         Dim f3 As String = My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Update.exe")
         UpdateProgress.Value = 100
         Label2.Text = "Update Downloaded."

@@ -96,12 +96,13 @@ Partial Public Class frmbrowser
         Dim Username As String = Habbo.Username
 
         cmbHabbos.Items.Remove(Username)
-        If cmbHabbos.Items.Count > 0 AndAlso cmbHabbos.SelectedItem Is Nothing Then
+        ' The chosen user left: this holds for the last user in the room too, who leaves none to choose.
+        If cmbHabbos.SelectedItem Is Nothing Then
             If btnMimic.Text = "Stop Mimic" Then
                 btnMimic.Text = "Start Mimic"
                 If chkAlertIfExit.Checked Then sckServer.SendData("BK" & "The user " & Username & " is not in the room anymore." & Chr1)
             End If
-            cmbHabbos.SelectedItem = cmbHabbos.Items.Item(0)
+            If cmbHabbos.Items.Count > 0 Then cmbHabbos.SelectedItem = cmbHabbos.Items.Item(0) Else CurrentHabbo = Nothing
         End If
     End Sub
 End Class

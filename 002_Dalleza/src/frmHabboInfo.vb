@@ -48,6 +48,8 @@ Public Class frmHabboInfo
             Me.pbAvatar.Invoke(New ThreadSafePic(AddressOf ThreadSafePicture), New Object() {Me.Images(4), False})
 
 
+        Catch ex As ThreadAbortException
+            ' Abort closes the form, so nothing is shown on it.
         Catch ex As Exception
             Try
 
@@ -104,9 +106,8 @@ Public Class frmHabboInfo
             If Not Me.Direction = 8 Then
                 Me.Direction = CByte(IIf(sender Is Me.pbLeft, IIf(Me.Direction = 7, 0, Me.Direction + 1), IIf(Me.Direction = 0, 7, Me.Direction - 1)))
 
+                Me.pbAvatar.Image = Me.Images.Item(Me.Direction)
             End If
-
-            Me.pbAvatar.Image = Me.Images.Item(Me.Direction)
 
         Catch ex As Exception
             MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -34,7 +34,7 @@ Public Class frmlogin
             btnLogin.Enabled = True
             MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-        My.Settings.DomainCheck = cmbHotel.SelectedText.ToString
+        My.Settings.DomainCheck = cmbHotel.Text
         My.Settings.Save()
         My.Settings.Reload()
     End Sub
@@ -110,7 +110,7 @@ Public Class frmlogin
         With My.Settings
             cmbHotel.SelectedIndex = .HotelDomain
             txtMail.Text = .Mail
-            txtPassword.Text = .Password
+            txtPassword.Text = Unprotect(.Password)
             chkDefault.Checked = .DefaultHabbo
             chkRemember.Checked = .Remember
         End With
@@ -142,8 +142,8 @@ Public Class frmlogin
             End If
         End If
 
-        chkDefault.Checked = True
-        chkRemember.Checked = True
+        chkDefault.Checked = My.Settings.DefaultHabbo
+        chkRemember.Checked = My.Settings.Remember
         btnLogin.Focus()
 
     End Sub
@@ -159,7 +159,7 @@ Public Class frmlogin
 
             If chkRemember.Checked = True Then
                 .Mail = txtMail.Text
-                .Password = txtPassword.Text
+                .Password = Protect(txtPassword.Text)
                 .DefaultHabbo = chkDefault.Checked
                 .HotelDomain = cmbHotel.SelectedIndex
                 .Remember = chkRemember.Checked
@@ -175,4 +175,24 @@ Public Class frmlogin
 
         End With
     End Sub
+
+    ''' <summary>
+    ''' The remembered password is kept in the settings protected for this Windows user, not as
+    ''' plain text.
+    ''' </summary>
+    Private Shared Function Protect(ByVal Password As String) As String
+        Return Convert.ToBase64String(Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(Password), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+    End Function
+
+    ''' <summary>
+    ''' A stored value that cannot be unprotected, such as one saved as plain text before, reads
+    ''' as no password.
+    ''' </summary>
+    Private Shared Function Unprotect(ByVal Stored As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(Stored), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch ex As Exception
+            Return String.Empty
+        End Try
+    End Function
 End Class

@@ -53,7 +53,8 @@ Public Class frmMimicOptions
                 Dim binaryfmt As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
                 stream = New IO.FileStream(file, IO.FileMode.Open)
                 OriginalFilters = DirectCast(binaryfmt.Deserialize(stream), List(Of ListViewItem))
-                lstFilters.Items.AddRange(OriginalFilters.ToArray)
+                ' The list shows copies, so a filter ticked or edited since is seen at closing.
+                lstFilters.Items.AddRange(OriginalFilters.Select(Function(Filter) CType(Filter.Clone, ListViewItem)).ToArray)
 
             Catch ex As Exception
                 MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -75,13 +76,14 @@ Public Class frmMimicOptions
     Private Sub btnSave_Click(sender As Object, e As EventArgs)
         Dim stream As IO.FileStream = Nothing
         Try
+            ' The snapshot is replaced only once the file is open.
+            stream = New IO.FileStream(AppDomain.CurrentDomain.BaseDirectory + "mimic.dat", IO.FileMode.OpenOrCreate)
             If OriginalFilters.Count > 0 Then
                 OriginalFilters.Clear()
             End If
-            stream = New IO.FileStream(AppDomain.CurrentDomain.BaseDirectory + "mimic.dat", IO.FileMode.OpenOrCreate)
             Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
             For Each item As ListViewItem In lstFilters.Items
-                OriginalFilters.Add(item)
+                OriginalFilters.Add(CType(item.Clone, ListViewItem))
             Next
             Me.TopMost = False
             formatter.Serialize(stream, OriginalFilters)
@@ -96,16 +98,19 @@ Public Class frmMimicOptions
         End Try
     End Sub
 
-    Private Sub frmPackets_FormClosing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
+    Private Sub frmPackets_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.Save()
+        ' Only the user's close is turned into a hide; the program's exit or Windows' shutdown goes on.
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
-        Me.Hide()
         If lstFilters.Items.Count <> OriginalFilters.Count Then
             DisplayAlert()
             Return
         Else
+            ' Each item's tick and texts are compared with the snapshot's.
             For i As Integer = 0 To OriginalFilters.Count - 1
-                If Not lstFilters.Items(i).Equals(OriginalFilters(i)) Then
+                Dim Item As ListViewItem = lstFilters.Items(i), Saved As ListViewItem = OriginalFilters(i)
+                If Item.Checked <> Saved.Checked OrElse Not Enumerable.SequenceEqual(Item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(S) S.Text), Saved.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(S) S.Text)) Then
                     DisplayAlert()
                     Return
                 End If
@@ -128,7 +133,7 @@ Public Class frmMimicOptions
                 frmSearch.Hide()
                 Me.Hide()
                 lstFilters.Items.Clear()
-                lstFilters.Items.AddRange(OriginalFilters.ToArray)
+                lstFilters.Items.AddRange(OriginalFilters.Select(Function(Filter) CType(Filter.Clone, ListViewItem)).ToArray)
                 Exit Select
         End Select
     End Sub
@@ -194,13 +199,14 @@ Public Class frmMimicOptions
         Dim stream As IO.FileStream = Nothing
         Try
             Me.TopMost = False
+            ' The snapshot is replaced only once the file is open.
+            stream = New IO.FileStream(AppDomain.CurrentDomain.BaseDirectory + "mimic.dat", IO.FileMode.OpenOrCreate)
             If OriginalFilters.Count > 0 Then
                 OriginalFilters.Clear()
             End If
-            stream = New IO.FileStream(AppDomain.CurrentDomain.BaseDirectory + "mimic.dat", IO.FileMode.OpenOrCreate)
             Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
             For Each item As ListViewItem In lstFilters.Items
-                OriginalFilters.Add(item)
+                OriginalFilters.Add(CType(item.Clone, ListViewItem))
             Next
             Me.TopMost = False
             formatter.Serialize(stream, OriginalFilters)

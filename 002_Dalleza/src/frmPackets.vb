@@ -82,8 +82,8 @@ Partial Public Class frmPackets
                 Else
                     rtbSCKServer.Clear()
                 End If
-                Me.TopMost = True
             End If
+            Me.TopMost = True
         Catch ex As Exception
             Me.TopMost = False
             DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -176,6 +176,7 @@ Partial Public Class frmPackets
 
             End Try
         End With
+        TempRtb.Dispose()
     End Sub
 
     ''' <summary>
@@ -273,6 +274,7 @@ Partial Public Class frmPackets
 
             End Try
         End With
+        TempRtb.Dispose()
     End Sub
 
     ''' <summary>
@@ -390,9 +392,9 @@ Partial Public Class frmPackets
     ''' </summary>
     Friend ReadOnly SpecialLine As String = Convert.ToChar(29) + Convert.ToChar(32)
     ''' <summary>
-    ''' Snapshot of the filters as last loaded or saved. It holds the same ListViewItem objects
-    ''' shown in lstFilters, which is what frmPackets_Load, the save handlers and
-    ''' frmPackets_FormClosing rely on to detect unsaved edits.
+    ''' Snapshot of the filters as last loaded or saved: copies of the ListViewItem objects shown
+    ''' in lstFilters, so that frmPackets_FormClosing sees a filter ticked, unticked or edited
+    ''' since then as an unsaved edit.
     ''' </summary>
     Dim OriginalFilters As New List(Of ListViewItem)
 
@@ -413,9 +415,9 @@ Partial Public Class frmPackets
                 Dim bf As New BinaryFormatter
                 fs = New System.IO.FileStream(FileName, System.IO.FileMode.Open)
                 OriginalFilters = bf.Deserialize(fs)
-                ' The list shows the very objects held in OriginalFilters, so immediately after
+                ' The list shows copies of the items held in OriginalFilters, so immediately after
                 ' loading, frmPackets_FormClosing sees no changes.
-                lstFilters.Items.AddRange(OriginalFilters.ToArray)
+                lstFilters.Items.AddRange(OriginalFilters.Select(Function(Filter) CType(Filter.Clone, ListViewItem)).ToArray)
             End If
         Catch ex As Exception
             Me.TopMost = False
@@ -442,13 +444,14 @@ Partial Public Class frmPackets
         Dim file As FileStream = Nothing
         Dim bf As BinaryFormatter
         Try
+            ' The snapshot is replaced only once the file is open.
+            file = New FileStream(AppDomain.CurrentDomain.BaseDirectory & "filters.dat", FileMode.OpenOrCreate)
             If OriginalFilters.Count > 0 Then
                 OriginalFilters.Clear()
             End If
-            file = New FileStream(AppDomain.CurrentDomain.BaseDirectory & "filters.dat", FileMode.OpenOrCreate)
             bf = New BinaryFormatter
             For Each item As ListViewItem In lstFilters.Items
-                OriginalFilters.Add(item)
+                OriginalFilters.Add(CType(item.Clone, ListViewItem))
             Next
             ' The whole List(Of ListViewItem) is written with BinaryFormatter, the same format
             ' that frmPackets_Load deserialises.
@@ -469,23 +472,26 @@ Partial Public Class frmPackets
     End Sub
 
     ''' <summary>
-    ''' Closing never destroys the form. Settings are saved, the close is cancelled, and the form is
-    ''' only hidden, so logs and filters survive until it is shown again.
+    ''' The user's close never destroys the form. Settings are saved, the close is cancelled, and the
+    ''' form is only hidden, so logs and filters survive until it is shown again.
     ''' </summary>
-    Private Sub frmPackets_FormClosing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
+    Private Sub frmPackets_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The checkboxes bound to My.Settings update on property change, so this writes their
         ' current states too.
         My.Settings.Save()
+        ' Only the user's close is turned into a hide; the program's exit or Windows' shutdown goes on.
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
         ' A different count means filters were added or removed since the last load or save.
         If lstFilters.Items.Count <> OriginalFilters.Count Then
             DisplayAlert()
             Exit Sub
         End If
-        ' With equal counts, each list item is compared with the snapshot entry at the same index,
-        ' so a reorder or a replaced item also counts as unsaved.
+        ' With equal counts, each list item's tick and texts are compared with the snapshot entry at
+        ' the same index, so a reorder, a replaced, ticked or edited item also counts as unsaved.
         For i As Integer = 0 To OriginalFilters.Count - 1
-            If Not lstFilters.Items.Item(i).Equals(OriginalFilters.Item(i)) Then
+            Dim Item As ListViewItem = lstFilters.Items.Item(i), Saved As ListViewItem = OriginalFilters.Item(i)
+            If Item.Checked <> Saved.Checked OrElse Not Enumerable.SequenceEqual(Item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(S) S.Text), Saved.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(S) S.Text)) Then
                 DisplayAlert()
                 Exit Sub
             End If
@@ -507,10 +513,10 @@ Partial Public Class frmPackets
         ElseIf question = System.Windows.Forms.DialogResult.No Then
             frmSearch.Hide()
             Me.Hide()
-            ' Rolling back discards added items and restores removed ones, using the snapshot
-            ' objects.
+            ' Rolling back discards added items and restores removed ones, using copies of the
+            ' snapshot.
             lstFilters.Items.Clear()
-            lstFilters.Items.AddRange(OriginalFilters.ToArray)
+            lstFilters.Items.AddRange(OriginalFilters.Select(Function(Filter) CType(Filter.Clone, ListViewItem)).ToArray)
         Else
             ' do nothing
         End If
@@ -602,13 +608,14 @@ Partial Public Class frmPackets
         Dim file As FileStream = Nothing
         Dim bf As BinaryFormatter
         Try
+            ' The snapshot is replaced only once the file is open.
+            file = New FileStream(AppDomain.CurrentDomain.BaseDirectory & "filters.dat", FileMode.OpenOrCreate)
             If OriginalFilters.Count > 0 Then
                 OriginalFilters.Clear()
             End If
-            file = New FileStream(AppDomain.CurrentDomain.BaseDirectory & "filters.dat", FileMode.OpenOrCreate)
             bf = New BinaryFormatter
             For Each item As ListViewItem In lstFilters.Items
-                OriginalFilters.Add(item)
+                OriginalFilters.Add(CType(item.Clone, ListViewItem))
             Next
             bf.Serialize(file, OriginalFilters)
 

@@ -99,10 +99,11 @@ Public Class frmSearch
     ''' to the first match.
     ''' </summary>
     Private Sub ButtonX1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindNext.Click
+        ' The text may have been shortened since the last hit: the search starts no later than its end.
         If chkCase.Checked = True Then
-            Index = Rtb.Find(txtToSearch.Text, Index, RichTextBoxFinds.MatchCase)
+            Index = Rtb.Find(txtToSearch.Text, Math.Min(Index, Rtb.TextLength), RichTextBoxFinds.MatchCase)
         Else
-            Index = Rtb.Find(txtToSearch.Text, Index, RichTextBoxFinds.None)
+            Index = Rtb.Find(txtToSearch.Text, Math.Min(Index, Rtb.TextLength), RichTextBoxFinds.None)
         End If
 
         ' We need to check if there are any matches at all

@@ -96,7 +96,10 @@ Namespace Dalleza.Tool.Habbos
                 Packet = HD.PacketRest
                 Dim Habbo As Habbo = HD.Habbo
                 If Habbo IsNot Nothing Then
-                    HabboList.Add(Habbo)
+                    ' Every use of HabboList locks it: the queued threads and the UI thread share it.
+                    SyncLock HabboList
+                        HabboList.Add(Habbo)
+                    End SyncLock
                     Various.SafeEvent(ItemAddedEvent, Habbo)
                 End If
             End While
@@ -111,19 +114,25 @@ Namespace Dalleza.Tool.Habbos
             TQueue.Enqueue(T)
         End Sub
         Private Sub ThreadRemove(ByVal RoomID As Integer)
-            For Each K As Habbo In HabboList
-                If K.RoomIDDecoded = RoomID Then
-                    HabboList.Remove(K)
-                    Various.SafeEvent(ItemRemovedEvent, K)
-                    Exit For
-                End If
-            Next
+            Dim Removed As Habbo = Nothing
+            SyncLock HabboList
+                For Each K As Habbo In HabboList
+                    If K.RoomIDDecoded = RoomID Then
+                        HabboList.Remove(K)
+                        Removed = K
+                        Exit For
+                    End If
+                Next
+            End SyncLock
+            If Removed IsNot Nothing Then Various.SafeEvent(ItemRemovedEvent, Removed)
         End Sub
         ''' <summary>
         ''' Clears the HabboList
         ''' </summary>
         Public Sub Clear()
-            HabboList.Clear()
+            SyncLock HabboList
+                HabboList.Clear()
+            End SyncLock
         End Sub
 
         ''' <summary>
@@ -131,12 +140,14 @@ Namespace Dalleza.Tool.Habbos
         ''' </summary>
         Public Function Find(ByVal Username As String) As Habbo
             Dim Habbo As Habbo = Nothing
-            For Each K As Habbo In HabboList
-                If K.Username = Username Then
-                    Habbo = K
-                    Exit For
-                End If
-            Next
+            SyncLock HabboList
+                For Each K As Habbo In HabboList
+                    If K.Username = Username Then
+                        Habbo = K
+                        Exit For
+                    End If
+                Next
+            End SyncLock
             Return Habbo
         End Function
         ''' <summary>
@@ -144,12 +155,14 @@ Namespace Dalleza.Tool.Habbos
         ''' </summary>
         Public Function Find(ByVal RoomID As Integer) As Habbo
             Dim Habbo As Habbo = Nothing
-            For Each K As Habbo In HabboList
-                If K.RoomIDDecoded = RoomID Then
-                    Habbo = K
-                    Exit For
-                End If
-            Next
+            SyncLock HabboList
+                For Each K As Habbo In HabboList
+                    If K.RoomIDDecoded = RoomID Then
+                        Habbo = K
+                        Exit For
+                    End If
+                Next
+            End SyncLock
             Return Habbo
         End Function
 
