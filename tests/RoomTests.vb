@@ -140,8 +140,14 @@ Public Class RoomTests
                        Forms.frmbrowser.btnVisit.PerformClick()
                    End Sub)
             Assert.Equal("D^H" & Vl(77) & C1, GameLink.Read(Link.Client, C1))
+            UI.Post(Sub()
+                        Forms.frmbrowser.txtRoomID.Text = ""
+                        Forms.RoomRaider.Show()
+                        Forms.RoomRaider.BtnRaidStart.PerformClick()
+                    End Sub)
+            Assert.Equal("You have to write an ID.", UI.TakeMessage())
+            Assert.False(UI.Run(Function() Forms.RoomRaider.Raider.Enabled))
             UI.Run(Sub()
-                       Forms.RoomRaider.Show()
                        Forms.RoomRaider.txtstart.Text = "5"
                        Forms.RoomRaider.txtend.Text = "8"
                        Forms.RoomRaider.ComboBox1.Text = "Fast"

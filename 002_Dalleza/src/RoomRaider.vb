@@ -102,6 +102,13 @@ Public Class RoomRaider
     Private Sub RaidStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRaidStart.Click
         ' With an empty end box, or an empty start box, the start number is not copied. The run then
         ' continues from the ID the browser already holds; with an empty end box only Stop can end it.
+        ' Without either there is no room to begin at, and the run does not start.
+        If My.Forms.frmbrowser.txtRoomID.Text = "" AndAlso (txtstart.Text = "" OrElse txtend.Text = "") Then
+            Me.TopMost = False
+            MessageBoxEx.Show("You have to write an ID.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.TopMost = True
+            Return
+        End If
         If txtend.Text = "" Then
         Else
             txtstart.Enabled = False

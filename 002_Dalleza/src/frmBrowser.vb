@@ -52,7 +52,6 @@ Partial Public Class frmbrowser
             IO.File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory & "ServerToClient.txt", frmPackets.rtbSCKClient.Text)
             IO.File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory & "ClientToServer.txt", frmPackets.rtbSCKServer.Text)
         End If
-        ' Application.Exit would be cancelled by frmPackets and frmMimicOptions, which only hide when closed.
         My.Settings.Save()
         End
     End Sub

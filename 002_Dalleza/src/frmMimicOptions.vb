@@ -121,7 +121,10 @@ Public Class frmMimicOptions
     End Sub
 
     Private Sub DisplayAlert()
+        ' The form stays open while it asks, so the always-on-top form is lowered as for its other boxes.
+        Me.TopMost = False
         Dim result As DialogResult = MessageBoxEx.Show("There are unsaved changes, would you like to save them?", "Unsaved", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+        Me.TopMost = True
 
         Select Case result
             Case Windows.Forms.DialogResult.Yes

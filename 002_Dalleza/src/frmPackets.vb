@@ -505,7 +505,9 @@ Partial Public Class frmPackets
     ''' the form open, because the close was already cancelled.
     ''' </summary>
     Private Sub DisplayAlert()
+        Me.TopMost = False
         Dim question As System.Windows.Forms.DialogResult = DevComponents.DotNetBar.MessageBoxEx.Show("There are unsaved changes, would you like to save them?", "Unsaved", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+        Me.TopMost = True
         If question = System.Windows.Forms.DialogResult.Yes Then
             btnSave_Click(Me, New EventArgs)
             frmSearch.Hide()
