@@ -56,24 +56,24 @@ Partial Class Encode_Decode
         'btnDecode
         '
         Me.btnDecode.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.btnDecode.ColorTable = CType(3, DevComponents.DotNetBar.eButtonColor)
+        Me.btnDecode.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
         Me.btnDecode.ForeColor = System.Drawing.Color.Black
         Me.btnDecode.Location = New System.Drawing.Point(85, 164)
         Me.btnDecode.Name = "btnDecode"
         Me.btnDecode.Size = New System.Drawing.Size(70, 25)
-        Me.btnDecode.Style = CType(7, DevComponents.DotNetBar.eDotNetBarStyle)
+        Me.btnDecode.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
         Me.btnDecode.TabIndex = 43
         Me.btnDecode.Text = "Decode"
         '
         'btnEncode
         '
         Me.btnEncode.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.btnEncode.ColorTable = CType(3, DevComponents.DotNetBar.eButtonColor)
+        Me.btnEncode.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
         Me.btnEncode.ForeColor = System.Drawing.Color.Black
         Me.btnEncode.Location = New System.Drawing.Point(9, 164)
         Me.btnEncode.Name = "btnEncode"
         Me.btnEncode.Size = New System.Drawing.Size(70, 25)
-        Me.btnEncode.Style = CType(7, DevComponents.DotNetBar.eDotNetBarStyle)
+        Me.btnEncode.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
         Me.btnEncode.TabIndex = 2
         Me.btnEncode.Text = "Encode"
         '

@@ -64,7 +64,7 @@ Partial Class frmSearch
         'btnFind
         '
         Me.btnFind.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.btnFind.ColorTable = CType(3, DevComponents.DotNetBar.eButtonColor)
+        Me.btnFind.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
         Me.btnFind.Location = New System.Drawing.Point(4, 50)
         Me.btnFind.Name = "btnFind"
         Me.btnFind.Size = New System.Drawing.Size(75, 23)
@@ -75,7 +75,7 @@ Partial Class frmSearch
         'btnFindNext
         '
         Me.btnFindNext.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.btnFindNext.ColorTable = CType(3, DevComponents.DotNetBar.eButtonColor)
+        Me.btnFindNext.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
         Me.btnFindNext.Location = New System.Drawing.Point(141, 51)
         Me.btnFindNext.Name = "btnFindNext"
         Me.btnFindNext.Size = New System.Drawing.Size(75, 23)

@@ -69,7 +69,7 @@ Partial Class frmSetFilters
         'btnOk
         '
         Me.btnOk.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.btnOk.ColorTable = CType(3, DevComponents.DotNetBar.eButtonColor)
+        Me.btnOk.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
         resources.ApplyResources(Me.btnOk, "btnOk")
         Me.btnOk.Name = "btnOk"
         Me.btnOk.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
@@ -77,7 +77,7 @@ Partial Class frmSetFilters
         'btnCancel
         '
         Me.btnCancel.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.btnCancel.ColorTable = CType(3, DevComponents.DotNetBar.eButtonColor)
+        Me.btnCancel.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
         resources.ApplyResources(Me.btnCancel, "btnCancel")
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
