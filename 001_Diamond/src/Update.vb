@@ -61,18 +61,12 @@ Public Class Update
                 ProgressBarX1.Visible = True
             End If
         Else
-            Dim File = "C:\Program Files\Dalleza\Version.txt"
             ' Each leftover is deleted on its own, whether or not the ones before it were there.
             If System.IO.File.Exists("C:\Program Files\Dalleza\Version.txt") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\Version.txt")
-            File = "C:\Program Files\Dalleza\Update.exe"
             If System.IO.File.Exists("C:\Program Files\Dalleza\Update.exe") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\Update.exe")
-            File = "C:\Program Files\Dalleza\Update.vbs"
             If System.IO.File.Exists("C:\Program Files\Dalleza\Update.vbs") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\Update.vbs")
-            File = "C:\Program Files\Dalleza\READ ME.txt"
             If System.IO.File.Exists("C:\Program Files\Dalleza\READ ME.txt") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\READ ME.txt")
-            File = "C:\Program Files\Dalleza\dalleza.png"
             If System.IO.File.Exists("C:\Program Files\Dalleza\dalleza.png") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\dalleza.png")
-            File = "C:\Program Files\Dalleza\Update.zip"
             If System.IO.File.Exists("C:\Program Files\Dalleza\Update.zip") = True Then System.IO.File.Delete("C:\Program Files\Dalleza\Update.zip")
             Label1.Text = "You Have The Latest Version"
             If CBool(My.Settings.Entered) Then
