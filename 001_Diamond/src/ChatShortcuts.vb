@@ -153,10 +153,10 @@ Public Class ChatShortcuts
     ''' Runs once, when the form loads and before it is first shown, so the title is settled before
     ''' the user sees it.
     ''' </summary>
-    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ChatShortcuts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         EnableGlass = False
 
-        ' My.Settings.Entered is a stored Boolean setting. When it is False, the trial suffix is
+        ' My.Settings.Entered is a stored setting. When it reads as False, the trial suffix is
         ' added to the caption; otherwise the designer's "Chat Shortcuts" stays. The check runs
         ' only at load, so a change to the setting later shows up only on the next load.
         If My.Settings.Entered = False Then

@@ -1,6 +1,6 @@
 Public Class RareValues
 
-    Private Sub Form24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub RareValues_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.EnableGlass = False
         ' Entered is a String setting defaulting to "True"; comparing with False converts it to
         ' Boolean, so other text throws.

@@ -5,7 +5,7 @@ Public Class Update
         Dim id As System.Security.Principal.WindowsIdentity = System.Security.Principal.WindowsIdentity.GetCurrent()
         Return New System.Security.Principal.WindowsPrincipal(id).IsInRole(System.Security.Principal.WindowsBuiltInRole.Administrator)
     End Function
-    Private Sub Form28_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Update_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Process.Start(New ProcessStartInfo("RunDll32.exe", "InetCpl.cpl,ClearMyTracksByProcess 8"))
 
         If HasPermission() Then
