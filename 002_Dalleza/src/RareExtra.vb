@@ -1,5 +1,4 @@
 Imports System.Net.Sockets
-Imports Jeax.Habbo.Encoding
 ''' <summary>
 ''' Window with a docked browser that the designer points at the fansite.
 ''' </summary>

@@ -2,7 +2,6 @@ Imports System.Drawing.Color
 Imports System.IO
 Imports System.Net
 Imports System.Windows.Forms
-Imports Dalleza.Loading
 Imports DevComponents.DotNetBar
 Imports System.Security.Principal
 Imports System.Diagnostics
