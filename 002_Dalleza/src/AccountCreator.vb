@@ -18,7 +18,7 @@ Public Class AccountCreator
         End Try
     End Sub
 
-    Private Sub ComboBoxEx4_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles CmbGender.SelectedIndexChanged
+    Private Sub CmbGender_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles CmbGender.SelectedIndexChanged
         Try
             If CmbGender.SelectedItem.ToString = "Male" Then
                 Me.PictureBox1.Visible = True
@@ -31,7 +31,7 @@ Public Class AccountCreator
         End Try
     End Sub
 
-    Private Sub ButtonX1_Click(sender As System.Object, e As System.EventArgs) Handles BtnCreate.Click
+    Private Sub BtnCreate_Click(sender As System.Object, e As System.EventArgs) Handles BtnCreate.Click
         Try
             If CmbGender.SelectedItem.ToString = "Male" Then
                 AccountBrowser.WebBrowser1.Document.GetElementById("radio-button-boy").InvokeMember("click")
@@ -56,7 +56,7 @@ Public Class AccountCreator
     End Sub
 
 
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Request.Tick
+    Private Sub Request_Tick(sender As System.Object, e As System.EventArgs) Handles Request.Tick
         Try
             If TxtEmail.Text = "" Or TxtPassword.Text = "" Then
                 BtnCreate.Enabled = False
@@ -72,7 +72,7 @@ Public Class AccountCreator
         End Try
     End Sub
 
-    Private Sub ButtonX2_Click(sender As System.Object, e As System.EventArgs) Handles BtnGenerate.Click
+    Private Sub BtnGenerate_Click(sender As System.Object, e As System.EventArgs) Handles BtnGenerate.Click
         Try
             MailGrabber.Start() 'Start To Grab Emails
         Catch ex As Exception
@@ -121,7 +121,7 @@ Public Class AccountCreator
         End Try
     End Sub
 
-    Private Sub Checker_Tick(sender As System.Object, e As System.EventArgs) Handles EmailLength.Tick
+    Private Sub EmailLength_Tick(sender As System.Object, e As System.EventArgs) Handles EmailLength.Tick
         Try
             If TxtEmail.Text = "" Then 'If E-mail Is Empty
                 MailGrabber.Start() 'Start Grabbing Emails

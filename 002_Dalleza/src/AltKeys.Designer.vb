@@ -65,7 +65,7 @@ Partial Class AltKeys
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "Form18"
+        Me.Name = "AltKeys"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Alt Keys"
         Me.TopMost = True

@@ -21,7 +21,7 @@ Public Class AltKeys
         EnableGlass = False
     End Sub
 
-    Private Sub Form18_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AltKeys_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The title gains the trial suffix only when LogFormat64 converts to False; otherwise the
         ' designer's "Alt Keys" title stays.
         If Not CBool(My.Settings.LogFormat64) Then

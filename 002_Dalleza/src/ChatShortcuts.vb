@@ -145,7 +145,7 @@ Public Class ChatShortcuts
     ''' <summary>
     ''' Runs once as the window loads, before the user can pick anything.
     ''' </summary>
-    Private Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ChatShortcuts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.EnableGlass = False
 
         ' CBool turns the stored setting into a Boolean. When it is False, the title bar text gets

@@ -43,7 +43,7 @@ Public Class EncodeDecodeForm
         End Try
     End Sub
 
-    Private Sub Encode_Decode_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub EncodeDecodeForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The title changes only when the LogFormat64 setting converts to False. The two
         ' MessageBoxEx properties are shared, so they style every later message box, including the
         ' error boxes above.

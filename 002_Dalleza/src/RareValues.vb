@@ -557,7 +557,7 @@ Public Class RareValues
     ''' Outdated button. It is purely informational, like the help button, and touches no item
     ''' data.
     ''' </summary>
-    Private Sub ButtonX1_Click(sender As System.Object, e As System.EventArgs) Handles BtnOutdated.Click
+    Private Sub BtnOutdated_Click(sender As System.Object, e As System.EventArgs) Handles BtnOutdated.Click
 
         Me.TopMost = False
         ' The message is split into two lines the same way as the help text. The modal box
@@ -570,7 +570,7 @@ Public Class RareValues
     ''' Extra Info button, gated by the same trial flag read at load. Trial users get
     ''' TrialAlert. Otherwise the RareExtra form is opened on a search for the selected item.
     ''' </summary>
-    Private Sub ButtonX2_Click(sender As System.Object, e As System.EventArgs) Handles BtnMissing.Click
+    Private Sub BtnMissing_Click(sender As System.Object, e As System.EventArgs) Handles BtnMissing.Click
         If My.Settings.LogFormat64 = False Then
 
             ' TrialAlert.Show is not modal. TopMost is therefore restored immediately after

@@ -21,7 +21,7 @@ Public Class Update
 
 
     Private WithEvents Downloader As New WebClient
-    Private Sub Form28_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub Update_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Process.Start(New ProcessStartInfo("RunDll32.exe", "InetCpl.cpl,ClearMyTracksByProcess 8"))
 
         If HasPermission Then

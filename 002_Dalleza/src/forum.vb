@@ -15,7 +15,7 @@ Public Class forum
 
     End Sub
 
-    Private Sub Form9_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub forum_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         WebBrowser1.IsWebBrowserContextMenuEnabled = False
         WebBrowser1.WebBrowserShortcutsEnabled = False
         EnableGlass = False

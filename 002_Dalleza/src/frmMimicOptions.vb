@@ -39,7 +39,7 @@ Public Class frmMimicOptions
 
     Dim OriginalFilters As New List(Of ListViewItem)
 
-    Private Sub frmPackets_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMimicOptions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim file As String = AppDomain.CurrentDomain.BaseDirectory + "mimic.dat"
         Dim stream As IO.FileStream = Nothing
         If IO.File.Exists(file) Then
@@ -98,7 +98,7 @@ Public Class frmMimicOptions
         End Try
     End Sub
 
-    Private Sub frmPackets_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmMimicOptions_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.Save()
         ' Only the user's close is turned into a hide; the program's exit or Windows' shutdown goes on.
         If e.CloseReason <> CloseReason.UserClosing Then Return
