@@ -7,8 +7,7 @@ Public Class AccountCreator
             CmbMonth.Text = "1"
             CmbDay.Text = "2"
             CmbYear.Text = "1950"
-            Dim TextColour As Color = Color.White
-            DevComponents.DotNetBar.MessageBoxEx.MessageBoxTextColor = TextColour
+            DevComponents.DotNetBar.MessageBoxEx.MessageBoxTextColor = Color.White
             DevComponents.DotNetBar.MessageBoxEx.EnableGlass = False
             If Not CBool(My.Settings.LogFormat64) Then
                 Me.TitleText = "Habbo Account Creator (Trial Version)"

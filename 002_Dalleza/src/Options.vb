@@ -69,9 +69,6 @@ Public Class Options
     End Sub
 
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
-        Dim moduleName As String = System.Diagnostics.Process.GetCurrentProcess.MainModule.ModuleName
-        Dim executableName As String = System.IO.Path.GetFileNameWithoutExtension(moduleName)
-
         ' Application.Exit runs only if the restarter process started; if Start throws, the
         ' message box shows and the client keeps running.
         Try

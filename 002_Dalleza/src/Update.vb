@@ -49,10 +49,10 @@ Public Class Update
 
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
         ' A failed download counts as a blank file: the server could not be reached.
-        Dim str As String = If(e.Error Is Nothing, My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt"), "")
+        Dim latestversion As String = If(e.Error Is Nothing, My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt"), "")
 
-        If Not str = Application.ProductVersion Then 'if the downloaded version differs from this one then...
-            If (str = "") Then 'if the file is blank the server could not be reached
+        If Not latestversion = Application.ProductVersion Then 'if the downloaded version differs from this one then...
+            If (latestversion = "") Then 'if the file is blank the server could not be reached
                 Label1.Text = "Cannot Connect To Update Server " & vbCrLf & " - Please Try Again Later" 'label will show
                 Label1.ForeColor = Color.Red
                 TitleText = "Update - Failed!"

@@ -31,8 +31,7 @@ Public Class Updater
 
         Try
             If HasPermission() Then
-                Dim objProcess As Process = System.Diagnostics.Process.GetCurrentProcess()
-                objProcess.PriorityClass = ProcessPriorityClass.Normal
+                Process.GetCurrentProcess().PriorityClass = ProcessPriorityClass.Normal
                 Dim DownloadedFile As String = "C:\Program Files\Dalleza\Version.txt"
                 WebClient1.DownloadFileAsync(New Uri("http://files.example/version.txt"), DownloadedFile)
                 Dim DownloadedURL As String = "C:\Program Files\Dalleza\URL.txt"
@@ -64,9 +63,9 @@ Public Class Updater
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
 
         ' A failed download counts as a blank file: the server could not be reached.
-        Dim f2 As String = If(e.Error Is Nothing, My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt"), "")
-        If f2 <> Application.ProductVersion Then
-            If f2 = "" Then
+        Dim latestversion As String = If(e.Error Is Nothing, My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Version.txt"), "")
+        If latestversion <> Application.ProductVersion Then
+            If latestversion = "" Then
                 Label1.Text = "Cannot Connect To Update Server " & vbCrLf & " - Please Try Again Later"
                 Label1.ForeColor = color.Red
                 Me.TitleText = "Update - Failed!"
@@ -137,12 +136,6 @@ Public Class Updater
 
     Private Sub WebClient2_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles WebClient2.DownloadProgressChanged
         UpdateProgress.Value = e.ProgressPercentage
-        Dim totalSize As Long
-        Dim totalBytesD As Long
-        totalSize = Math.Round(e.TotalBytesToReceive / 1024)
-        totalBytesD = Math.Round(e.BytesReceived / 1024)
-        If totalSize < 1 Then totalSize = 1
-        If totalBytesD < 1 Then totalBytesD = 1
     End Sub
 
 End Class

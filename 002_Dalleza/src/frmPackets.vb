@@ -247,7 +247,7 @@ Partial Public Class frmPackets
         Dim TempRtb As New RichTextBox
 
         With TempRtb
-            .Text = Value.ToString
+            .Text = Value
 
             If Not chkSyntSCKServer.Checked Then
                 ' "Syntax Highlighting" unticked: the line stays plain text.
@@ -288,8 +288,7 @@ Partial Public Class frmPackets
     ''' this form is locked, which avoids flicker from the temporary selection moves.
     ''' </summary>
     Private Sub RtfAppend(ByVal RichTextBox As RichTextBox, ByVal Rtf As String)
-        Dim Selway As IntPtr = Handle
-        LockWindowUpdate(Selway.ToInt32)
+        LockWindowUpdate(Handle.ToInt32)
         Dim selectionstart As Integer
         Dim selectionlength As Integer
         With RichTextBox
