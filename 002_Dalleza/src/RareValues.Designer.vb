@@ -27,12 +27,12 @@ Partial Class RareValues
         Me.StyleManager1 = New DevComponents.DotNetBar.StyleManager(Me.components)
         Me.gbInfo = New System.Windows.Forms.GroupBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.lblSSOTicket = New System.Windows.Forms.Label()
+        Me.lblPrice = New System.Windows.Forms.Label()
         Me.TxtMotto = New System.Windows.Forms.TextBox()
         Me.TxtPrice = New System.Windows.Forms.TextBox()
-        Me.lblPort = New System.Windows.Forms.Label()
+        Me.lblCategory = New System.Windows.Forms.Label()
         Me.TxtCateogory = New System.Windows.Forms.TextBox()
-        Me.lblHost = New System.Windows.Forms.Label()
+        Me.lblDate = New System.Windows.Forms.Label()
         Me.TxtDate = New System.Windows.Forms.TextBox()
         Me.ComboBoxEx1 = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.Elephant_Mini = New DevComponents.Editors.ComboItem()
@@ -85,12 +85,12 @@ Partial Class RareValues
         'gbInfo
         '
         Me.gbInfo.Controls.Add(Me.Label1)
-        Me.gbInfo.Controls.Add(Me.lblSSOTicket)
+        Me.gbInfo.Controls.Add(Me.lblPrice)
         Me.gbInfo.Controls.Add(Me.TxtMotto)
         Me.gbInfo.Controls.Add(Me.TxtPrice)
-        Me.gbInfo.Controls.Add(Me.lblPort)
+        Me.gbInfo.Controls.Add(Me.lblCategory)
         Me.gbInfo.Controls.Add(Me.TxtCateogory)
-        Me.gbInfo.Controls.Add(Me.lblHost)
+        Me.gbInfo.Controls.Add(Me.lblDate)
         Me.gbInfo.Controls.Add(Me.TxtDate)
         Me.gbInfo.Location = New System.Drawing.Point(15, 52)
         Me.gbInfo.Name = "gbInfo"
@@ -109,16 +109,16 @@ Partial Class RareValues
         Me.Label1.TabIndex = 13
         Me.Label1.Text = "Motto:"
         '
-        'lblSSOTicket
+        'lblPrice
         '
-        Me.lblSSOTicket.AutoSize = True
-        Me.lblSSOTicket.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSSOTicket.ForeColor = System.Drawing.Color.Yellow
-        Me.lblSSOTicket.Location = New System.Drawing.Point(3, 93)
-        Me.lblSSOTicket.Name = "lblSSOTicket"
-        Me.lblSSOTicket.Size = New System.Drawing.Size(86, 13)
-        Me.lblSSOTicket.TabIndex = 7
-        Me.lblSSOTicket.Text = "Credits Value:"
+        Me.lblPrice.AutoSize = True
+        Me.lblPrice.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPrice.ForeColor = System.Drawing.Color.Yellow
+        Me.lblPrice.Location = New System.Drawing.Point(3, 93)
+        Me.lblPrice.Name = "lblPrice"
+        Me.lblPrice.Size = New System.Drawing.Size(86, 13)
+        Me.lblPrice.TabIndex = 7
+        Me.lblPrice.Text = "Credits Value:"
         '
         'TxtMotto
         '
@@ -143,16 +143,16 @@ Partial Class RareValues
         Me.TxtPrice.TabIndex = 6
         Me.TxtPrice.Text = "425"
         '
-        'lblPort
+        'lblCategory
         '
-        Me.lblPort.AutoSize = True
-        Me.lblPort.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPort.ForeColor = System.Drawing.Color.Yellow
-        Me.lblPort.Location = New System.Drawing.Point(3, 54)
-        Me.lblPort.Name = "lblPort"
-        Me.lblPort.Size = New System.Drawing.Size(61, 13)
-        Me.lblPort.TabIndex = 3
-        Me.lblPort.Text = "Category:"
+        Me.lblCategory.AutoSize = True
+        Me.lblCategory.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCategory.ForeColor = System.Drawing.Color.Yellow
+        Me.lblCategory.Location = New System.Drawing.Point(3, 54)
+        Me.lblCategory.Name = "lblCategory"
+        Me.lblCategory.Size = New System.Drawing.Size(61, 13)
+        Me.lblCategory.TabIndex = 3
+        Me.lblCategory.Text = "Category:"
         '
         'TxtCateogory
         '
@@ -165,16 +165,16 @@ Partial Class RareValues
         Me.TxtCateogory.TabIndex = 2
         Me.TxtCateogory.Text = "Classic Rares"
         '
-        'lblHost
+        'lblDate
         '
-        Me.lblHost.AutoSize = True
-        Me.lblHost.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblHost.ForeColor = System.Drawing.Color.Yellow
-        Me.lblHost.Location = New System.Drawing.Point(3, 16)
-        Me.lblHost.Name = "lblHost"
-        Me.lblHost.Size = New System.Drawing.Size(95, 13)
-        Me.lblHost.TabIndex = 1
-        Me.lblHost.Text = "Released Date:"
+        Me.lblDate.AutoSize = True
+        Me.lblDate.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDate.ForeColor = System.Drawing.Color.Yellow
+        Me.lblDate.Location = New System.Drawing.Point(3, 16)
+        Me.lblDate.Name = "lblDate"
+        Me.lblDate.Size = New System.Drawing.Size(95, 13)
+        Me.lblDate.TabIndex = 1
+        Me.lblDate.Text = "Released Date:"
         '
         'TxtDate
         '
@@ -417,11 +417,11 @@ Partial Class RareValues
     End Sub
     Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
     Friend WithEvents gbInfo As System.Windows.Forms.GroupBox
-    Friend WithEvents lblSSOTicket As System.Windows.Forms.Label
+    Friend WithEvents lblPrice As System.Windows.Forms.Label
     Friend WithEvents TxtPrice As System.Windows.Forms.TextBox
-    Friend WithEvents lblPort As System.Windows.Forms.Label
+    Friend WithEvents lblCategory As System.Windows.Forms.Label
     Friend WithEvents TxtCateogory As System.Windows.Forms.TextBox
-    Friend WithEvents lblHost As System.Windows.Forms.Label
+    Friend WithEvents lblDate As System.Windows.Forms.Label
     Friend WithEvents TxtDate As System.Windows.Forms.TextBox
     Friend WithEvents TxtMotto As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

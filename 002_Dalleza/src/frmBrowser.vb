@@ -4,12 +4,11 @@ Partial Public Class frmbrowser
     'Requise par le Concepteur Windows Form
     Private components As System.ComponentModel.IContainer
 
-    Public Const MOUSEEVENTF_MIDDLEDOWN As Integer = &H20
     ''' <summary>
-    ''' Holds two characters: code 29, then the character whose code is MOUSEEVENTF_MIDDLEDOWN's
-    ''' value, so changing that constant changes this string.
+    ''' Holds two characters, codes 29 and 32: the marker that stands in for Environment.NewLine
+    ''' inside filter fields, as frmPackets.SpecialLine.
     ''' </summary>
-    Friend ReadOnly SpecialLine As String = Convert.ToChar(29) & Convert.ToChar(MOUSEEVENTF_MIDDLEDOWN)
+    Friend ReadOnly SpecialLine As String = Convert.ToChar(29) & Convert.ToChar(32)
     ''' <summary>
     ''' Control characters with codes 1 and 2, kept as Char values to join into message text.
     ''' </summary>

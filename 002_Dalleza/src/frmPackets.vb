@@ -347,23 +347,23 @@ Partial Public Class frmPackets
         Try
             If txtOld.Text <> String.Empty Then
                 With lstFilters
-                    Dim myString As New ListViewItem
+                    Dim nitem As New ListViewItem
                     If chkConvertCharsFilters.Checked = True Then
                         ' Placeholders are expanded in the old and new values only. Newlines in
                         ' all three fields become SpecialLine.
-                        myString = New ListViewItem(New String() {txtOld.Text.Replace("{1}", frmbrowser.Chr1).Replace("{2}", frmbrowser.Chr2).Replace(Environment.NewLine, SpecialLine), txtNew.Text.Replace("{1}", frmbrowser.Chr1).Replace("{2}", frmbrowser.Chr2).Replace(Environment.NewLine, SpecialLine), txtDescription.Text.Replace(Environment.NewLine, SpecialLine)})
+                        nitem = New ListViewItem(New String() {txtOld.Text.Replace("{1}", frmbrowser.Chr1).Replace("{2}", frmbrowser.Chr2).Replace(Environment.NewLine, SpecialLine), txtNew.Text.Replace("{1}", frmbrowser.Chr1).Replace("{2}", frmbrowser.Chr2).Replace(Environment.NewLine, SpecialLine), txtDescription.Text.Replace(Environment.NewLine, SpecialLine)})
                     Else
-                        myString = New ListViewItem(New String() {txtOld.Text.Replace(Environment.NewLine, SpecialLine), txtNew.Text.Replace(Environment.NewLine, SpecialLine), txtDescription.Text.Replace(Environment.NewLine, SpecialLine)})
+                        nitem = New ListViewItem(New String() {txtOld.Text.Replace(Environment.NewLine, SpecialLine), txtNew.Text.Replace(Environment.NewLine, SpecialLine), txtDescription.Text.Replace(Environment.NewLine, SpecialLine)})
                     End If
                     ' Duplicates are judged only by item.Text, the first column, using an exact,
                     ' case-sensitive string comparison.
                     For Each item As ListViewItem In .Items
-                        If item.Text = myString.Text Then
+                        If item.Text = nitem.Text Then
                             DevComponents.DotNetBar.MessageBoxEx.Show("This item already exists.", "Adding", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Exit Sub
                         End If
                     Next
-                    .Items.Add(myString)
+                    .Items.Add(nitem)
                     .Items(.Items.Count - 1).Checked = True
                 End With
             Else
@@ -573,14 +573,14 @@ Partial Public Class frmPackets
         Try
             If txtOld.Text <> String.Empty Then
                 With lstFilters
-                    Dim myString As New ListViewItem
+                    Dim nitem As New ListViewItem
                     If chkConvertCharsFilters.Checked = True Then
-                        myString = New ListViewItem(New String() {txtOld.Text.Replace("{1}", frmbrowser.Chr1).Replace("{2}", frmbrowser.Chr2).Replace(Environment.NewLine, SpecialLine), txtNew.Text.Replace("{1}", frmbrowser.Chr1).Replace("{2}", frmbrowser.Chr2).Replace(Environment.NewLine, SpecialLine), txtDescription.Text.Replace(Environment.NewLine, SpecialLine)})
+                        nitem = New ListViewItem(New String() {txtOld.Text.Replace("{1}", frmbrowser.Chr1).Replace("{2}", frmbrowser.Chr2).Replace(Environment.NewLine, SpecialLine), txtNew.Text.Replace("{1}", frmbrowser.Chr1).Replace("{2}", frmbrowser.Chr2).Replace(Environment.NewLine, SpecialLine), txtDescription.Text.Replace(Environment.NewLine, SpecialLine)})
                     Else
-                        myString = New ListViewItem(New String() {txtOld.Text.Replace(Environment.NewLine, SpecialLine), txtNew.Text.Replace(Environment.NewLine, SpecialLine), txtDescription.Text.Replace(Environment.NewLine, SpecialLine)})
+                        nitem = New ListViewItem(New String() {txtOld.Text.Replace(Environment.NewLine, SpecialLine), txtNew.Text.Replace(Environment.NewLine, SpecialLine), txtDescription.Text.Replace(Environment.NewLine, SpecialLine)})
                     End If
                     For Each item As ListViewItem In .Items
-                        If item.Text = myString.Text Then
+                        If item.Text = nitem.Text Then
                             Me.TopMost = False
                             DevComponents.DotNetBar.MessageBoxEx.Show("This item already exists.", "Adding", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Me.TopMost = True
@@ -588,7 +588,7 @@ Partial Public Class frmPackets
                         End If
                     Next
                     ' The new item is added checked and last, so Items.Count - 1 addresses it.
-                    .Items.Add(myString)
+                    .Items.Add(nitem)
                     .Items(.Items.Count - 1).Checked = True
                 End With
             Else
