@@ -135,7 +135,7 @@ Public Class frmlogin
         frmbrowser.Hide()
         frmPackets.Hide()
 
-        If CBool(My.Settings.AutoLogin) Then
+        If My.Settings.AutoLogin Then
             If txtMail.Text = "" Or txtPassword.Text = "" Or cmbHotel.Text = "" Then
             Else
                 btnLogin.PerformClick()
