@@ -25,7 +25,7 @@ Partial Public Class frmPackets
 
     End Sub
 
-#Region "Pick as is"
+#Region "Send"
     ''' <summary>
     ''' Only shows a message box; nothing is sent.
     ''' </summary>
