@@ -87,7 +87,6 @@ Public Class Update
             MessageBoxEx.Show(e.Error.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
-        Dim UpdateReader1 = My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Update.exe")
         Label2.Text = "Update Downloaded."
         Label2.ForeColor = Color.Red
         Process.Start("C:\Program Files\Dalleza\Update.exe")
