@@ -103,7 +103,6 @@ Public Class Update
             Return
         End If
 
-        Dim str As String = My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Update.exe")
         UpdateProgress.Value = 100
         Label2.Text = "Update Downloaded."
         Label2.ForeColor = Color.Red

@@ -122,7 +122,6 @@ Public Class Updater
             MessageBoxEx.Show(e.Error.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
-        Dim f3 As String = My.Computer.FileSystem.ReadAllText("C:\Program Files\Dalleza\Update.exe")
         UpdateProgress.Value = 100
         Label2.Text = "Update Downloaded."
         Label2.ForeColor = color.Red
